@@ -1,0 +1,86 @@
+Partial Class frmCU
+    Inherits System.Windows.Forms.Form
+
+#Region " Codice generato da Progettazione Windows Form "
+
+    Friend WithEvents cmdEliminaModuloH As Janus.Windows.EditControls.UIButton
+    Friend WithEvents grpTIPOINVIO As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents txtPROTOCOLLO As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label266 As System.Windows.Forms.Label
+    Friend WithEvents txtPROTOCOLLO_SOST_ANN As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label267 As System.Windows.Forms.Label
+    Friend WithEvents optTipoInvio_2 As Janus.Windows.EditControls.UIRadioButton
+    Friend WithEvents optTipoInvio_1 As Janus.Windows.EditControls.UIRadioButton
+    Friend WithEvents UiTabPageH As Janus.Windows.UI.Tab.UITab
+    Friend WithEvents UiTabPageH1 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents UiGroupBox42 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents UiTabPageH2 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents UiGroupBox43 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents cmbAU001031 As Janus.Windows.EditControls.UIComboBox
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001030 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents txtAU001029 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label268 As System.Windows.Forms.Label
+    Friend WithEvents cmbAU001033 As Janus.Windows.EditControls.UIComboBox
+    Friend WithEvents Label270 As System.Windows.Forms.Label
+    Friend WithEvents Label269 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001032 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents chkAU001036 As Janus.Windows.EditControls.UICheckBox
+    Friend WithEvents txtAU001039 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtAU001038 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label275 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001035 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label274 As System.Windows.Forms.Label
+    Friend WithEvents Label272 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001037 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtAU001034 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label273 As System.Windows.Forms.Label
+    Friend WithEvents Label271 As System.Windows.Forms.Label
+    Friend WithEvents UiGroupBox45 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents txtAU001062 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label288 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001061 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label287 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001060 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label286 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001056 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label285 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001059 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label284 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001058 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label283 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001057 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label282 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001055 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label281 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001054 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label280 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001053 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label279 As System.Windows.Forms.Label
+    Friend WithEvents Label278 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001052 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents UiGroupBox44 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents txtAU001042 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtAU001041 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label276 As System.Windows.Forms.Label
+    Friend WithEvents Label277 As System.Windows.Forms.Label
+    Friend WithEvents UiTabPageH3 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents UiGroupBox48 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents Label314 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001138 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label312 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001137 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label313 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001136 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label310 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001135 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label311 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001134 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label308 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001133 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label309 As System.Windows.Forms.Label
+    Friend WithEvents txtAU001132 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label307 As System.Windows.Forms.Label
+#End Region
+End Class

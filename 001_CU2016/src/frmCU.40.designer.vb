@@ -1,0 +1,60 @@
+Partial Class frmCU
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtDN001004 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001003 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001002 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001001 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label634 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001043 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label635 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001042 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label636 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001041 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label191 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001040 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label192 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001039 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label193 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001038 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label194 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001037 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label195 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001036 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label196 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001035 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label197 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001034 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label198 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001033 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label199 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001032 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label200 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001031 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label201 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001030 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label202 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001029 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label203 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001028 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001027 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001026 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001025 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label207 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001024 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label208 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001023 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label451 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001022 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label633 As System.Windows.Forms.Label
+    Friend WithEvents txtDN001021 As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents txtDB001111 As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtDF001808 As Janus.Windows.GridEX.EditControls.NumericEditBox
+
+End Class

@@ -201,6 +201,7 @@ Public Class Licenza
             xOutput = "1F8BFBFF000206C2"
         Else
             'Testiamo se il codice della macchina è del processore è leggibile e corretto
+            Try
             Dim query As New ManagementObjectSearcher("Select * From Win32_Processor")
             Dim queryCollection As ManagementObjectCollection = query.Get()
 
@@ -208,6 +209,8 @@ Public Class Licenza
                 xOutput = mo("ProcessorID")
             Next
             query = Nothing
+            Catch
+            End Try
             mo = Nothing
             If Len(Trim(xOutput)) = 0 Then
                 'Inserisco il numero della macchina virtuale

@@ -11,7 +11,7 @@ Namespace Janus.Windows.GridEX
         Private _byRow As New Dictionary(Of DataRow, GridEXRow)
         Private _view As DataView
         Private _row As Integer = -1
-        Private _sync As Boolean
+        Private _sync, _pending, _stale As Boolean
         Private _layout As GridEXLayout
 
         Public ReadOnly Property RootTable As Table
@@ -76,15 +76,28 @@ Namespace Janus.Windows.GridEX
             Dim t = TryCast(dataSource, DataTable)
             If TypeOf dataSource Is DataSet Then t = CType(dataSource, DataSet).Tables(dataMember)
             If TypeOf dataSource Is DataView Then t = CType(dataSource, DataView).Table
+            If _view IsNot Nothing Then RemoveHandler _view.ListChanged, AddressOf ViewChanged
             _view = If(t Is Nothing, Nothing, New DataView(t))   ' its default row state filter leaves deleted rows out
+            If _view IsNot Nothing Then AddHandler _view.ListChanged, AddressOf ViewChanged
             _byRow.Clear()
             _items.Clear()
             _row = -1
             Refetch()
         End Sub
 
+        ' Rows the program adds to or changes in the bound table show without a Refetch, as a bound grid's do.
+        Private Sub ViewChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+            _stale = True
+            ShowLater()
+        End Sub
+
+        Private Sub Fresh()
+            If _stale Then Refetch()
+        End Sub
+
         ' Re-reads the bound rows and applies the filter.
         Public Sub Refetch()
+            _stale = False
             If _view IsNot Nothing Then
                 Dim known = _byRow
                 _byRow = New Dictionary(Of DataRow, GridEXRow)
@@ -105,7 +118,8 @@ Namespace Janus.Windows.GridEX
         Public Function AddItem() As GridEXRow
             Dim r As New GridEXRow(Me)
             _items.Add(r)
-            Refetch()
+            _shown.Add(r)   ' shown until the next filter or Refetch
+            ShowRows()
             Return r
         End Function
 
@@ -117,12 +131,14 @@ Namespace Janus.Windows.GridEX
 
         Public Shadows ReadOnly Property RowCount As Integer
             Get
+                Fresh()
                 Return _shown.Count
             End Get
         End Property
 
         Public ReadOnly Property RecordCount As Integer
             Get
+                Fresh()
                 Return _shown.Count
             End Get
         End Property
@@ -130,11 +146,13 @@ Namespace Janus.Windows.GridEX
         ' The current row among the displayed ones; -1 when there is none.
         Public Property Row As Integer
             Get
+                Fresh()
                 Return _row
             End Get
             Set(value As Integer)
+                Fresh()
                 If value >= -1 AndAlso value < _shown.Count Then _row = value
-                ShowCurrent()
+                ShowLater()
             End Set
         End Property
 
@@ -146,12 +164,14 @@ Namespace Janus.Windows.GridEX
 
         Friend ReadOnly Property ShownRows As List(Of GridEXRow)
             Get
+                Fresh()
                 Return _shown
             End Get
         End Property
 
         Friend ReadOnly Property CurrentItem As GridEXRow
             Get
+                Fresh()
                 Return If(_row >= 0 AndAlso _row < _shown.Count, _shown(_row), Nothing)
             End Get
         End Property
@@ -174,23 +194,34 @@ Namespace Janus.Windows.GridEX
         Private Sub ShowRows()
             _row = Math.Min(_row, _shown.Count - 1)
             If _row < 0 AndAlso _shown.Count > 0 Then _row = 0
-            _sync = True
-            MyBase.RowCount = If(MyBase.ColumnCount = 0, 0, _shown.Count)
-            _sync = False
-            Invalidate()
-            ShowCurrent()
+            ShowLater()
         End Sub
 
-        Private Sub ShowCurrent()
-            If _row < 0 OrElse _row >= MyBase.RowCount Then Return
+        ' The DataGridView catches up with the rows and the current row once the caller's loop is done.
+        Private Sub ShowLater()
+            If _pending OrElse Not IsHandleCreated Then Return
+            _pending = True
+            BeginInvoke(New MethodInvoker(AddressOf Sync))
+        End Sub
+
+        Private Sub Sync()
+            Fresh()
+            _pending = False
+            _sync = True
+            MyBase.RowCount = If(MyBase.ColumnCount = 0, 0, _shown.Count)
             For c = 0 To MyBase.ColumnCount - 1
-                If MyBase.Columns(c).Visible Then
-                    _sync = True
+                If _row >= 0 AndAlso MyBase.Columns(c).Visible Then
                     CurrentCell = Me(c, _row)
-                    _sync = False
-                    Return
+                    Exit For
                 End If
             Next
+            _sync = False
+            Invalidate()
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            Sync()
         End Sub
 
         Friend Shared Function TextOf(v As Object) As String
@@ -204,6 +235,7 @@ Namespace Janus.Windows.GridEX
         End Function
 
         Protected Overrides Sub OnCellValueNeeded(e As DataGridViewCellValueEventArgs)
+            Fresh()
             If e.RowIndex < _shown.Count AndAlso e.ColumnIndex < RootTable.Columns.Count Then
                 Dim v = _shown(e.RowIndex).Cells(e.ColumnIndex).Value
                 e.Value = If(RootTable.Columns(e.ColumnIndex).IsCheck, CObj(AsBool(v)), TextOf(v))
@@ -231,9 +263,9 @@ Namespace Janus.Windows.GridEX
             InvalidateCell(e.ColumnIndex, e.RowIndex)
         End Sub
 
-        Protected Overrides Sub OnCellDoubleClick(e As DataGridViewCellEventArgs)
-            MyBase.OnCellDoubleClick(e)
-            If e.RowIndex < 0 OrElse e.RowIndex >= _shown.Count Then Return
+        Protected Overrides Sub OnCellMouseDoubleClick(e As DataGridViewCellMouseEventArgs)
+            MyBase.OnCellMouseDoubleClick(e)
+            If e.Button <> MouseButtons.Left OrElse e.RowIndex < 0 OrElse e.RowIndex >= _shown.Count Then Return
             If e.ColumnIndex >= 0 AndAlso RootTable.Columns(e.ColumnIndex).IsCheck Then Return
             _row = e.RowIndex
             RaiseEvent RowDoubleClick(Me, New RowActionEventArgs(_shown(e.RowIndex)))

@@ -94,7 +94,7 @@ Partial Public Class frmInvioTelematico
     Private Function FormattaDataFile(ByVal DData As String) As String
         If Trim(DData) <> "" Then
             If IsDate(DData) Then
-                FormattaDataFile = Year(CDate(DData)) & Format(Month(CDate(DData)), "00") & Format(Day(CDate(DData)), "00")
+                FormattaDataFile = Year(CDate(DData)) & Format(Month(CDate(DData)), "00") & Format(DateAndTime.Day(CDate(DData)), "00")
             Else
                 FormattaDataFile = "00000000"
             End If

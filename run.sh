@@ -21,6 +21,31 @@ build() {
   dotnet build CU2016.slnx -nologo -v q -clp:ErrorsOnly
 }
 
+# The data file where frmStart looks for it: the registry value CU2016/Costanti/Connessione (Mono
+# keeps it under ~/.mono/registry), else CommonApplicationData\ZallaFen\CU2016\Dati2016.mdb
+# (CommonApplicationData is /usr/share under Mono).
+datafile() {
+  local reg v=""
+  reg=$(find "$HOME/.mono/registry/CurrentUser" -ipath '*/vb and vba program settings/cu2016/costanti/values.xml' 2>/dev/null | head -1)
+  [ -n "$reg" ] && v=$(python3 -c 'import sys, xml.etree.ElementTree as E
+print(next((x.text or "" for x in E.parse(sys.argv[1]).getroot() if x.get("name") == "Connessione"), ""))' "$reg")
+  v=$(echo "$v" | tr '\\' /)
+  echo "${v:-/usr/share/ZallaFen/CU2016/Dati2016.mdb}"
+}
+
+# Makes the data file from 001_CU2016/Dati/Dati2016.sql when it is missing, and puts the
+# templates (001_CU2016/Dati/Modelli) beside it.
+makedata() {
+  local db dir
+  db=$(datafile) ; dir=$(dirname "$db")
+  mkdir -p "$dir"
+  if [ ! -f "$db" ]; then
+    sqlite3 -bail "$db" ".read '$ROOT/001_CU2016/Dati/Dati2016.sql'" || { rm -f "$db" ; exit 1 ; }
+    echo "made $db"
+  fi
+  if [ -d 001_CU2016/Dati/Modelli ] && [ ! -d "$dir/Modelli" ]; then cp -r 001_CU2016/Dati/Modelli "$dir/" ; fi
+}
+
 case "${1:-}" in
   test)
     install
@@ -40,7 +65,15 @@ PY
     exit $rc
     ;;
   start)
-    echo "CU2016.exe is not built yet (see README)." ; exit 1
+    install
+    exe="$ROOT/001_CU2016/src/bin/Debug/net48/CU2016.exe"
+    if [ ! -f "$exe" ] || [ -n "$(find . -name '*.vb*' -newer "$exe" -not -path '*/obj/*' -not -path '*/bin/*' | head -1)" ]; then build || true ; fi
+    [ -f "$exe" ] || { echo "CU2016.exe is not built yet (see README)." ; exit 1 ; }
+    makedata
+    export MONO_IOMAP=all TEMP="${TEMP:-${TMPDIR:-/tmp}}"
+    mkdir -p "$( . "${XDG_CONFIG_HOME:-$HOME/.config}/user-dirs.dirs" 2>/dev/null ; echo "${XDG_DESKTOP_DIR:-$HOME/Desktop}")"
+    cd "$(dirname "$exe")"
+    exec mono CU2016.exe
     ;;
   *) echo "usage: ./run.sh test | ./run.sh start" ; exit 2 ;;
 esac

@@ -34,6 +34,14 @@ Namespace ADODB
         adCmdText = 1
     End Enum
 
+    ' ADO's enum members, bare as VB6 saw them (frmSceltaModello names them so). A project import
+    ' of this module gives them without the shared members of System.Enum (Format, Parse, ...)
+    ' that an import of the enum types would bring in.
+    Public Module AdoConstants
+        Public Const adOpenDynamic As CursorTypeEnum = CursorTypeEnum.adOpenDynamic
+        Public Const adLockOptimistic As LockTypeEnum = LockTypeEnum.adLockOptimistic
+    End Module
+
     Public Class Connection
         Public Property ConnectionString As String = ""
         Public Property CursorLocation As CursorLocationEnum = CursorLocationEnum.adUseClient

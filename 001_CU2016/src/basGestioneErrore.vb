@@ -28,7 +28,7 @@ Module basGestioneErrore
                 ' the caller.
                 If RispostaERRORE = "N" Then
                     GestioneERRORE = "N"
-                    End
+                    CompilerServices.ProjectData.EndApp() ' what End does; End itself is not allowed in a class library (002)
                 Else
                     GestioneERRORE = "Y"
                 End If

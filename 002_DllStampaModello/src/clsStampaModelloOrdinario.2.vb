@@ -1,5 +1,6 @@
 Imports DllStampaModello.BasCostanti
 Imports ADODB
+Imports System.Windows.Forms
 Partial Public Class clsStampaModelloOrdinario
 
     ''' <summary>

@@ -1,5 +1,5 @@
 Imports DllStampaModello.clsStampaModelloOrdinario
-Imports MondoAbacoGestioneErrore.clsGestioneErrore
+Imports DllStampaModello.basGestioneErrore
 Imports ADODB
 Imports PDFCreatorPilotLib
 Partial Public Class clsStampaModelloOrdinario

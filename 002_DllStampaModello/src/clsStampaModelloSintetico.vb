@@ -1,5 +1,5 @@
 Imports ADODB
-Imports MondoAbacoGestioneErrore.basGestioneErrore
+Imports DllStampaModello.basGestioneErrore
 Imports PDFCreatorPilotLib
 Imports System.IO
 Imports System.Windows.Forms
@@ -339,7 +339,7 @@ Public Class clsStampaModelloSintetico
                 ' four-digit year. A value IsDate rejects leaves the three boxes empty.
                 If Len(Records_Aziende.Fields("DATANASCITA").Value) > 0 Then
                     If IsDate(Records_Aziende.Fields("DATANASCITA").Value) Then
-                        F1(16) = Format(Day(Records_Aziende.Fields("DATANASCITA").Value), "00")
+                        F1(16) = Format(DateAndTime.Day(Records_Aziende.Fields("DATANASCITA").Value), "00")
                         F1(17) = Format(Month(Records_Aziende.Fields("DATANASCITA").Value), "00")
                         F1(18) = Year(Records_Aziende.Fields("DATANASCITA").Value)
                     End If
@@ -384,7 +384,7 @@ Public Class clsStampaModelloSintetico
 
                 If Len(IndicaFirmaIntermediario) > 0 Then
                     If IsDate(IndicaFirmaIntermediario) Then
-                        F1(36) = Format(Day(IndicaFirmaIntermediario), "00")
+                        F1(36) = Format(DateAndTime.Day(IndicaFirmaIntermediario), "00")
                         F1(37) = Format(Month(IndicaFirmaIntermediario), "00")
                         F1(38) = Year(IndicaFirmaIntermediario)
                     End If
@@ -1370,7 +1370,7 @@ L0:
         ' nothing.
         If Len(Dato(8)) > 0 Then
             If IsDate(Dato(8)) Then
-                PDFFoglio.ShowTextAt(342, 148, Format(Day(Dato(8)), "00")) 'Giorno
+                PDFFoglio.ShowTextAt(342, 148, Format(DateAndTime.Day(Dato(8)), "00")) 'Giorno
                 PDFFoglio.ShowTextAt(366, 148, Format(Month(Dato(8)), "00")) 'Mese
                 PDFFoglio.ShowTextAt(380, 148, Year(Dato(8))) 'Anno
             End If
@@ -1379,7 +1379,7 @@ L0:
         If Prova = True Then Dato(9) = Now
         If Len(Dato(9)) > 0 Then
             If IsDate(Dato(9)) Then
-                PDFFoglio.ShowTextAt(428, 148, Format(Day(Dato(9)), "00"))
+                PDFFoglio.ShowTextAt(428, 148, Format(DateAndTime.Day(Dato(9)), "00"))
                 PDFFoglio.ShowTextAt(450, 148, Format(Month(Dato(9)), "00"))
                 PDFFoglio.ShowTextAt(478, 148, Year(Dato(9)))
             End If
@@ -1486,7 +1486,7 @@ L0:
         If Prova = True Then Dato(415) = Now
         If Len(Dato(415)) > 0 Then
             If IsDate(Dato(415)) Then
-                PDFFoglio.ShowTextAt(487, 630, Format(Day(Dato(415)), "00"))
+                PDFFoglio.ShowTextAt(487, 630, Format(DateAndTime.Day(Dato(415)), "00"))
                 PDFFoglio.ShowTextAt(509, 630, Format(Month(Dato(415)), "00"))
                 PDFFoglio.ShowTextAt(529, 630, Year(Dato(415)))
             End If

@@ -115,7 +115,7 @@ gestioneerrori:
         sCampo = " " & UCase(sCampo) & " "
         If InStr(GFlag, sCampo) > 0 Then Return "F"
         If InStr(GData, sCampo) > 0 Then Return "D"
-        If InStr(GTesto, sCampo) > 0 OrElse Left(sCampo, 3) = " DN" Then Return "T"
+        If InStr(GTesto, sCampo) > 0 OrElse Mid(sCampo, 1, 3) = " DN" Then Return "T"
         Return "N"
     End Function
 
@@ -135,7 +135,7 @@ gestioneerrori:
     Private Function ProvaLetturaFileTelematico(ByVal Percorso As String) As Boolean
         Try
             For Each Riga As String In IO.File.ReadLines(Percorso)
-                If Trim(Riga) <> "" AndAlso InStr("ABCDGHZ", Left(Riga, 1)) = 0 Then
+                If Trim(Riga) <> "" AndAlso InStr("ABCDGHZ", Mid(Riga, 1, 1)) = 0 Then
                     MsgBox("Il file selezionato non è un file telematico della Certificazione Unica.", MsgBoxStyle.Exclamation, "Controllo file")
                     Return False
                 End If

@@ -78,8 +78,13 @@ errori:
         rs.Close()
         For Each Codice As String In lstAziende.CheckedItems
             If Not Presenti.Contains(UCase(Codice)) Then
-                CodAnaAzienda = ""
+                ' As for a new company, a further one needs the multi-company licence.
+                If Presenti.Count > 0 AndAlso VersioneMultiaziendale() = False Then
+                    Close()
+                    Exit Sub
+                End If
                 SalvaAB_AZIENDE("", False, "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", True, Codice)
+                Presenti.Add(UCase(Codice))
             End If
         Next
         MsgBox("Importazione aziende terminata.", MsgBoxStyle.Information, Text)

@@ -56,13 +56,10 @@ Namespace ADODB
                 If kv.Length = 2 AndAlso kv(0).Trim().Equals("Data Source", StringComparison.OrdinalIgnoreCase) Then file = kv(1).Trim()
             Next
             If IO.Path.DirectorySeparatorChar = "/"c Then file = file.Replace("\"c, "/"c)
-            Db = New SqliteConnection("Data Source=" & file & ";Version=3;FailIfMissing=True")
+            ' Every Update is a transaction of its own: WAL with normal sync keeps those commits cheap.
+            Db = New SqliteConnection("Data Source=" & file & ";Version=3;FailIfMissing=True;Journal Mode=WAL;Synchronous=Normal")
             Try
                 Db.Open()
-                ' Every Update is a transaction of its own: WAL keeps those commits cheap.
-                Using cmd As SqliteCommand = Command("PRAGMA journal_mode=WAL; PRAGMA synchronous=NORMAL")
-                    cmd.ExecuteNonQuery()
-                End Using
             Catch
                 Db = Nothing
                 Throw

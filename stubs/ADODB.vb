@@ -77,11 +77,19 @@ Namespace ADODB
             ' SQLite has no ALTER COLUMN; its columns take any type, and the schema declares the
             ' types those conversions set.
             If Regex.IsMatch(CommandText, "^\s*ALTER\s+TABLE\s+\S+\s+ALTER\s+COLUMN\b", RegexOptions.IgnoreCase) Then Return
-            CommandText = Regex.Replace(CommandText, "^\s*DELETE\s+\*\s+FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
-            Using cmd As SqliteCommand = Command(CommandText)
+            Using cmd As SqliteCommand = Command(Sqlite(CommandText))
                 cmd.ExecuteNonQuery()
             End Using
         End Sub
+
+        ' The Access forms the code sends, in SQLite's words: DELETE * FROM, SELECT TOP n and
+        ' #m/d/yyyy# date literals (stored dates are text yyyy-MM-dd HH:mm:ss).
+        Friend Shared Function Sqlite(ByVal sql As String) As String
+            sql = sql.Trim().TrimEnd(";"c)
+            sql = Regex.Replace(sql, "^DELETE\s+\*\s+FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
+            sql = Regex.Replace(sql, "^SELECT\s+TOP\s+(\d+)\s+(.*)$", "SELECT $2 LIMIT $1", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+            Return Regex.Replace(sql, "#(\d{1,2})/(\d{1,2})/(\d{4})#", Function(d) "'" & New Date(CInt(d.Groups(3).Value), CInt(d.Groups(1).Value), CInt(d.Groups(2).Value)).ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "'")
+        End Function
 
         Friend Function Command(ByVal sql As String) As SqliteCommand
             If Db Is Nothing Then Throw AdoError(3709, "The connection cannot be used to perform this operation. It is either closed or invalid in this context.")
@@ -111,9 +119,8 @@ Namespace ADODB
         Public Sub Open(ByVal Source As Object, ByVal ActiveConnection As Connection, Optional ByVal CursorType As CursorTypeEnum = CursorTypeEnum.adOpenUnspecified, Optional ByVal LockType As LockTypeEnum = -1, Optional ByVal Options As Integer = -1)
             If Data IsNot Nothing Then Throw Connection.AdoError(3705, "Operation is not allowed when the object is open.")
             RowIds.Clear()
-            Dim sql As String = CStr(Source).Trim().TrimEnd(";"c)
+            Dim sql As String = Connection.Sqlite(CStr(Source))
             If sql.StartsWith("[") Then sql = "SELECT * FROM " & sql
-            sql = Regex.Replace(sql, "^SELECT\s+TOP\s+(\d+)\s+(.*)$", "SELECT $2 LIMIT $1", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             ' A one-table query without grouping can be written back: its rows carry their rowid.
             Dim m As Match = Regex.Match(sql, "^SELECT\s+[^(]+?\s+FROM\s+\[?(\w+)\]?(\s+(WHERE|ORDER)\b.*)?$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             Table = Nothing

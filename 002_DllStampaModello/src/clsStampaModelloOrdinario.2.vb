@@ -1,6 +1,5 @@
 Imports DllStampaModello.BasCostanti
 Imports ADODB
-Imports System.Windows.Forms
 Partial Public Class clsStampaModelloOrdinario
 
     ''' <summary>

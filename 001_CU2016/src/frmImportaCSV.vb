@@ -1035,8 +1035,6 @@ errGestione:
             Jump += 1
             AU001020 = CNumero(Csv.GetCell(ContaRows, Jump))
             Jump += 1
-            AU001021 = CNumero(Csv.GetCell(ContaRows, Jump))
-            Jump += 1
 
             AU001029 = VBL(TogliSpazi(Csv.GetCell(ContaRows, Jump)), 16)
             Jump += 1

@@ -4,7 +4,7 @@ Imports System.Reflection
 ' program opens while a test runs an action on the test's own thread.
 Public Module TestDialogs
 
-    ''' <summary>Runs azione; each modal dialog it opens is passed once to risposta with its message
+    ''' <summary>Runs azione; each modal dialog it opens is passed once each time it shows to risposta with its message
     ''' text ("" for a form that is not a message box). A result other than None closes the dialog
     ''' with that result; None leaves it to risposta (which may have clicked a button itself).
     ''' Returns the dialogs seen as "title|text".</summary>
@@ -14,6 +14,7 @@ Public Module TestDialogs
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
+                gestiti.RemoveWhere(Function(f) Not f.Visible)
                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If f.Modal AndAlso f.Visible AndAlso gestiti.Add(f) Then
                         Dim testo = TestoMessaggio(f)

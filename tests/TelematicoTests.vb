@@ -24,6 +24,7 @@ Public Class TelematicoTests
             f.Dispose()
         Next
         Threading.Thread.CurrentThread.CurrentCulture = Cultura
+        Cn.Close()
     End Sub
 
     ' A fresh data file, opened as the program's Base (what frmStart does).

@@ -8,10 +8,7 @@ Public Module TestProgramma
     ''' Returns the data file's path.</summary>
     Public Function ApriProgramma() As String
         Dim dati = NuovoFileDati()
-        Try
-            basModulo.Base.Close()
-        Catch ex As Runtime.InteropServices.COMException
-        End Try
+        ChiudiBase()
         basModulo.CartellaDtb = dati.Percorso
         basModulo.ConnessioneVista = dati.Connessione
         basModulo.Base.ConnectionString = basModulo.ConnessioneVista
@@ -26,6 +23,14 @@ Public Module TestProgramma
         basModulo.CodAnaAzienda = ""
         Return dati.Percorso
     End Function
+
+    ''' <summary>Closes basModulo.Base when a test left it open, as it is before frmStart opens it.</summary>
+    Public Sub ChiudiBase()
+        Try
+            basModulo.Base.Close()
+        Catch ex As Runtime.InteropServices.COMException
+        End Try
+    End Sub
 
     ''' <summary>Adds a company (a natural person) as frmGestioneModello saves one, through
     ''' basModulo.SalvaAB_AZIENDE; CodAnaAzienda is left on it. Returns its code.</summary>

@@ -12,6 +12,7 @@ Public Class frmPrintPreview
 
     Public Overloads Sub Show(ByVal document As PrintDocument, ByVal owner As IWin32Window, ByVal title As String)
         Me.Text = title
+        Me.Size = New Size(900, 700)    ' without a window manager to maximize it
         Me.WindowState = FormWindowState.Maximized
         Controls.Add(pnlPagine)
         For Each Pagina As Bitmap In Pagine(document)

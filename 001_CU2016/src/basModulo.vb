@@ -246,12 +246,14 @@ Module basModulo
     End Sub
 
     ''' <summary>
-    ''' Opens BaseAbaco on the Abaco database whose path is in AbaAziendale\Costanti\Connessione;
-    ''' False when that is not set, not there or does not open.
+    ''' Opens BaseAbaco on Abaco.mdb in Abaco's folder, AbaAziendale\Costanti\CartellaProgramma (the
+    ''' value that shows the import); False when that is not set, not there or does not open.
     ''' </summary>
     Public Function ApriDBAbaco() As Boolean
-        Dim Percorso As String = GetSetting("AbaAziendale", "Costanti", "Connessione", "")
-        If Percorso = "" OrElse Not IO.File.Exists(Percorso) Then Return False
+        Dim Cartella As String = GetSetting("AbaAziendale", "Costanti", "CartellaProgramma", "")
+        If Cartella = "" Then Return False
+        Dim Percorso As String = IO.Path.Combine(Cartella, "Abaco.mdb")
+        If Not IO.File.Exists(Percorso) Then Return False
         Try
             BaseAbaco = New ADODB.Connection
             BaseAbaco.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Percorso & ";"

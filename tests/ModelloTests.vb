@@ -186,18 +186,19 @@ Public Class ModelloTests
     Public Sub J17_ModificaApreIlRigoEOkLoSovrascrive()
         Dim f = ApriModello()
         NuovoPercipiente(f, "VRDLGU75B02F205A", "VERDI")
-        NuovoPercipiente(f, "BNCLRA85C45H501Z", "BIANCHI")
-        f.rptcD.Row = 1
+        NuovoPercipiente(f, "BNCLRA85C45H501Z", "BIANCHI", h:=True)
         Dim letti As New List(Of String)
-        Assert.Equal({"Certificazione Unica 2016|"}, ConDialoghi(Sub() Comando(f, "cmdModifica"),
+        Dim leggi = Function(cu As frmCU) cu.txtCF.Text & " " & cu.txtCOGNOME.Text & " " & cu.cmbSESSO.SelectedValue & " " & cu.txtAU001004.Value
+        f.rptcD.Row = 1
+        ConDialoghi(Sub() Comando(f, "cmdModifica"),
             Function(d, t)
                 Dim cu = TryCast(d, frmCU)
                 If cu Is Nothing Then Return DialogResult.Yes
-                letti.Add(cu.txtCF.Text & " " & cu.txtCOGNOME.Text & " " & cu.cmbSESSO.SelectedValue)
+                letti.Add(leggi(cu))
                 cu.txtCOGNOME.Text = "BIANCHINI"
                 Ok(cu)
                 Return DialogResult.None
-            End Function))
+            End Function)
         ' A double-click on the first row opens it the same way; Annulla leaves it.
         f.rptcD.Row = 0
         Dim doppio = GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
@@ -205,12 +206,13 @@ Public Class ModelloTests
             Function(d, t)
                 Dim cu = TryCast(d, frmCU)
                 If cu Is Nothing Then Return DialogResult.Yes
-                letti.Add(cu.txtCF.Text & " " & cu.txtCOGNOME.Text & " " & cu.cmbSESSO.SelectedValue)
+                letti.Add(leggi(cu))
                 Return DialogResult.Cancel
             End Function)
-        Assert.Equal({"BNCLRA85C45H501Z BIANCHI F", "VRDLGU75B02F205A VERDI F"}, letti)
+        Assert.Equal({"BNCLRA85C45H501Z BIANCHI F 500", "VRDLGU75B02F205A VERDI F 0"}, letti)
         Assert.Equal({"VERDI", "BIANCHINI"}, Griglia(f, "COGNOME"))
         Assert.Equal({"1", "2"}, Griglia(f, "PROGRESSIVO"))
+        Assert.Equal({"2|1|500"}, f.dsH.Tables("H").Select().Select(Function(x) x("PROGRESSIVO") & "|" & x("MODULO") & "|" & x("AU001004")))
         Chiudi(f)
     End Sub
 
@@ -244,16 +246,16 @@ Public Class ModelloTests
         Chiudi(f)
     End Sub
 
-    <Fact(Skip:="frmPrintPreview without a printer")>
+    <Fact>
     Public Sub J20_StampaElencoApreLAnteprimaDeiPercipienti()
         Dim f = ApriModello()
         NuovoPercipiente(f, "VRDLGU75B02F205A", "VERDI")
         Assert.Empty(Dialoghi(Sub() Comando(f, "cmdStampaLista")))
         Dim anteprima = Application.OpenForms.OfType(Of frmPrintPreview).Single()
-        Dim doc = CType(anteprima.Document, Janus.Windows.GridEX.GridEXPrintDocument)
-        Assert.Same(f.rptcD, doc.GridEX)
-        Assert.True(doc.DefaultPageSettings.Landscape)
-        Assert.Equal("ROSSI MARIO - Percipienti", doc.PageHeaderCenter)
+        Assert.Equal(f.Text, anteprima.Text)
+        ' One landscape A4 page.
+        Dim pagine = anteprima.Controls(0).Controls.OfType(Of PictureBox).Select(Function(p) p.Image.Size)
+        Assert.Equal({New Size(1169, 827)}, pagine)
         anteprima.Dispose()
         Chiudi(f)
     End Sub

@@ -3,8 +3,14 @@ Imports CU2016
 ' The model window (frmModello) and the payee editor (frmCU): jobs J14-J20 and J33, through the
 ' forms as the program opens them, on a fresh data file with one company.
 Public Class ModelloTests
+    Implements IDisposable
 
     Private Shared ReadOnly Forms As CU2016.My.MyProject.MyForms = CU2016.My.MyProject.Forms
+
+    ' The data file is left closed, as the other tests expect to find it.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Base.Close()
+    End Sub
 
     ' A new ordinary model of a new company, opened by frmGestioneModello's "Modello" button as the
     ' company list opens that form; the payees tab (which enables the list commands) is selected.

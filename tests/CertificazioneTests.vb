@@ -1,0 +1,132 @@
+Imports CU2016
+Imports Tests.ModelloAltriTests
+
+' The payee editor frmCU (jobs J29-J32), opened by frmModello's "Nuovo Rigo" on a new model.
+Public Class CertificazioneTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+    ' Opens frmCU by "Nuovo Rigo" on a new model, runs passi on it once shown, then leaves it by
+    ' Annulla; every dialog on the way is answered Yes. Returns the dialogs seen after frmCU.
+    Private Shared Function SuNuovoRigo(passi As Action(Of frmCU)) As List(Of String)
+        Dim f = ApriModello()
+        Dim errore As Exception = Nothing
+        Dim visti = ConDialoghi(Sub() Comando(f, "cmdInserisci"),
+            Function(d, t)
+                Dim cu = TryCast(d, frmCU)
+                If cu Is Nothing Then Return DialogResult.Yes
+                cu.BeginInvoke(Sub()
+                                   Try
+                                       passi(cu)
+                                   Catch ex As Exception
+                                       errore = ex
+                                   End Try
+                                   cu.cmdCancel.PerformClick()
+                               End Sub)
+                Return DialogResult.None
+            End Function)
+        If errore IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(errore).Throw()
+        Assert.Equal("Annulla|Annullare le modifiche in corso?", visti.Last())
+        Return visti.Skip(1).Take(visti.Count - 2).ToList()
+    End Function
+
+    ' Focus moves from the box to the next one, as with Tab.
+    Private Shared Sub Lascia(box As Control, testo As String, prossimo As Control)
+        box.Focus()
+        box.Text = testo
+        prossimo.Focus()
+    End Sub
+
+    Private Shared Sub Evento(box As Control, metodo As String, e As EventArgs)
+        GetType(Control).GetMethod(metodo, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, {e})
+    End Sub
+
+    <Fact>
+    Public Sub J29_CodiceFiscaleEComuneCompilanoGliAltriCampi()
+        Dim letti As String() = Nothing
+        Assert.Empty(SuNuovoRigo(
+            Sub(cu)
+                Lascia(cu.txtCF, "BNCLRA85C45H501Z", cu.txtCOGNOME)
+                Lascia(cu.txtCOMUNE2016, "Milano", cu.txtCOGNOME)
+                letti = {CStr(cu.cmbSESSO.SelectedValue), cu.txtDATANASCITA.Text, cu.txtCOMUNENASCITA.Text, cu.txtPRNASCITA.Text, cu.txtPR2016.Text, cu.txtCODICECOMUNE2016.Text}
+            End Sub))
+        Assert.Equal({"F", "05/03/1985", "ROMA", "RM", "MI", "F205"}, letti)
+    End Sub
+
+    <Fact>
+    Public Sub J30_ModuliDelQuadroGETuttiIMesi()
+        Dim letti As New List(Of String)
+        Dim righe As String() = Nothing
+        SuNuovoRigo(
+            Sub(cu)
+                cu.txtCF.Text = "VRDLGU75B02F205A" : cu.txtCOGNOME.Text = "VERDI"
+                cu.chkQuadroG.Checked = True
+                cu.cmdQuadroG.PerformClick()
+                cu.chkDC001008_3.Checked = True
+                cu.chkDC001007.Checked = True
+                letti.Add(cu.chkDC001008_3.Checked & " " & cu.chkDC001008_3.Enabled)
+                cu.txtDB001001.Value = 1000
+                cu.cmdNuovoModuloG.PerformClick()
+                cu.txtDB001001.Value = 2000
+                cu.cmdNuovoModuloG.PerformClick()
+                letti.Add(CStr(cu.udNModuliG.Value))
+                cu.udNModuliG.Value = 1
+                letti.Add(cu.udNModuliG.Value & " " & cu.txtDB001001.Value & " " & cu.chkDC001007.Checked)
+                cu.cmdEliminaModuloG.PerformClick()
+                cu.udNModuliG.Value = 1
+                letti.Add(cu.udNModuliG.Maximum & " " & cu.txtDB001001.Value)
+                righe = Forms.frmModello.dsG1.Tables("G1").Select().Select(Function(x) CStr(x("PROGRESSIVO") & "|" & x("MODULO") & "|" & x("DB001001"))).ToArray()
+            End Sub)
+        Assert.Equal({"False False", "3", "1 1000 True", "2 2000"}, letti)
+        Assert.Equal({"1|1|2000"}, righe)
+    End Sub
+
+    <Fact>
+    Public Sub J31_QuadroHCalcolaIlCampo8EModuli()
+        Dim letti As New List(Of String)
+        Dim righe As String() = Nothing
+        SuNuovoRigo(
+            Sub(cu)
+                cu.txtCF.Text = "VRDLGU75B02F205A" : cu.txtCOGNOME.Text = "VERDI"
+                cu.chkQuadroH.Checked = True
+                cu.cmdQuadroH.PerformClick()
+                cu.cmbAU001001.SelectedValue = "A"
+                cu.txtAU001004.Value = 1000 : cu.txtAU001005.Value = 200 : cu.txtAU001007.Value = 50
+                Evento(cu.txtAU001007, "OnKeyUp", New KeyEventArgs(Keys.D0))
+                cu.cmdNuovoModuloH.PerformClick()
+                cu.txtAU001004.Value = 300
+                Evento(cu.txtAU001004, "OnKeyUp", New KeyEventArgs(Keys.D0))
+                letti.Add(cu.udNModuliH.Value & " " & cu.txtAU001008.Value)
+                cu.cmdNuovoModuloH.PerformClick()
+                cu.udNModuliH.Value = 1
+                letti.Add(cu.txtAU001004.Value & " " & cu.txtAU001008.Value)
+                cu.cmdEliminaModuloH.PerformClick()
+                cu.udNModuliH.Value = 1
+                letti.Add(cu.udNModuliH.Maximum & " " & cu.txtAU001004.Value & " " & cu.txtAU001008.Value)
+                righe = Forms.frmModello.dsH.Tables("H").Select().Select(Function(x) CStr(x("PROGRESSIVO") & "|" & x("MODULO") & "|" & x("AU001008"))).ToArray()
+            End Sub)
+        Assert.Equal({"2 50", "1000 750", "2 300 50"}, letti)
+        Assert.Equal({"1|1|50"}, righe)
+    End Sub
+
+    <Fact>
+    Public Sub J32_DoppioClicSulCodiceAnnotazioneAggiungeLaDescrizione()
+        Dim testo As String = Nothing
+        Dim visti = SuNuovoRigo(
+            Sub(cu)
+                cu.chkQuadroG.Checked = True
+                cu.txtDN001001.Text = "AA"
+                Evento(cu.txtDN001001, "OnDoubleClick", EventArgs.Empty)
+                cu.txtDN001002.Text = "ZZ"
+                Evento(cu.txtDN001002, "OnDoubleClick", EventArgs.Empty)
+                testo = cu.txtANNOTAZIONI.Text
+            End Sub)
+        Assert.Equal(Environment.NewLine & "Tributi sospesi: alla ripresa della riscossione il contribuente versa da sé i tributi sospesi.", testo)
+        Assert.Equal({"Controllo|Codice assente in Tabella C annotazioni"}, visti)
+    End Sub
+End Class

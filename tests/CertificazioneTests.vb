@@ -9,6 +9,7 @@ Public Class CertificazioneTests
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
+        Base.Close()
     End Sub
 
     ' Opens frmCU by "Nuovo Rigo" on a new model, runs passi on it once shown, then leaves it by

@@ -21,11 +21,12 @@ Public Class ModelloAltriTests
         Return f
     End Function
 
-    ' After each test: every open form closed without its closing questions.
+    ' After each test: every open form closed without its closing questions, and the data file.
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
+        Base.Close()
     End Sub
 
     ' Clicks the command's item in the menu bar, as the user does.
@@ -116,6 +117,9 @@ Public Class ModelloAltriTests
         Dim f = ApriModello()
         NuovoPercipiente(f, "VRDLGU75B02F205A", "VERDI")
         Clic(f.rptcD, 0, 31)
+        Dim desktop = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+        Dim pdf = Function() If(IO.Directory.Exists(desktop), IO.Directory.GetFiles(desktop, "*.pdf"), {})
+        Dim prima = pdf()
         Dim messaggi As New List(Of String)
         Dim visti = ConDialoghi(Sub()
                                     Comando(f, "cmdStampaModello")
@@ -128,8 +132,7 @@ Public Class ModelloAltriTests
         Assert.Equal(2, visti.Count)
         Assert.Equal({"Versione demo, founzionalità non abilitata.", "Versione demo, founzionalità non abilitata."}, messaggi)
         Assert.Single(Righe("D"))
-        Dim desktop = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
-        Assert.False(IO.Directory.Exists(desktop) AndAlso IO.Directory.GetFiles(desktop, "*.pdf").Any())
+        Assert.Equal(prima, pdf())
     End Sub
 
     <Fact>

@@ -71,20 +71,23 @@ Public Class CertificazioneTests
                 cu.chkDC001008_3.Checked = True
                 cu.chkDC001007.Checked = True
                 letti.Add(cu.chkDC001008_3.Checked & " " & cu.chkDC001008_3.Enabled)
-                cu.txtDB001001.Value = 1000
+                cu.txtDB001001.Value = 1000 : cu.txtANNOTAZIONI.Text = "UNO"
                 cu.cmdNuovoModuloG.PerformClick()
-                cu.txtDB001001.Value = 2000
+                cu.txtDB001001.Value = 2000 : cu.txtANNOTAZIONI.Text = "DUE"
                 cu.cmdNuovoModuloG.PerformClick()
                 letti.Add(CStr(cu.udNModuliG.Value))
                 cu.udNModuliG.Value = 1
                 letti.Add(cu.udNModuliG.Value & " " & cu.txtDB001001.Value & " " & cu.chkDC001007.Checked)
                 cu.cmdEliminaModuloG.PerformClick()
                 cu.udNModuliG.Value = 1
-                letti.Add(cu.udNModuliG.Maximum & " " & cu.txtDB001001.Value)
-                righe = Forms.frmModello.dsG1.Tables("G1").Select().Select(Function(x) CStr(x("PROGRESSIVO") & "|" & x("MODULO") & "|" & x("DB001001"))).ToArray()
+                letti.Add(cu.udNModuliG.Maximum & " " & cu.txtDB001001.Value & " " & cu.txtANNOTAZIONI.Text)
+                With Forms.frmModello
+                    righe = .dsG1.Tables("G1").Select().Concat(.dsG2.Tables("G2").Select()).Concat(.dsG3.Tables("G3").Select()).
+                        Select(Function(x) CStr(x.Table.TableName & "|" & x("PROGRESSIVO") & "|" & x("MODULO"))).ToArray()
+                End With
             End Sub)
-        Assert.Equal({"False False", "3", "1 1000 True", "2 2000"}, letti)
-        Assert.Equal({"1|1|2000"}, righe)
+        Assert.Equal({"False False", "3", "1 1000 True", "2 2000 DUE"}, letti)
+        Assert.Equal({"G1|1|1", "G2|1|1", "G3|1|1"}, righe)
     End Sub
 
     <Fact>
@@ -129,5 +132,33 @@ Public Class CertificazioneTests
             End Sub)
         Assert.Equal(Environment.NewLine & "Tributi sospesi: alla ripresa della riscossione il contribuente versa da sé i tributi sospesi.", testo)
         Assert.Equal({"Controllo|Codice assente in Tabella C annotazioni"}, visti)
+    End Sub
+
+    ' A new payee whose module is added before Ok, in a list where a payee was deleted: it gets a
+    ' progressive of its own and Ok leaves the other payees as they were.
+    <Fact>
+    Public Sub NuovoPercipienteConPiuModuliNonToccaGliAltri()
+        Dim f = ApriModello()
+        NuovoPercipiente(f, "VRDLGU75B02F205A", "VERDI", h:=True)
+        NuovoPercipiente(f, "RSSMRA80A01H501U", "ROSSI", h:=True)
+        f.rptcD.Row = 0
+        ConDialoghi(Sub() Comando(f, "cmdElimina"), DialogResult.Yes)
+        ConDialoghi(Sub() Comando(f, "cmdInserisci"),
+            Function(d, t)
+                Dim cu = TryCast(d, frmCU)
+                If cu Is Nothing Then Return DialogResult.Yes
+                cu.BeginInvoke(Sub()
+                                   cu.txtCF.Text = "BNCLRA85C45H501Z" : cu.txtCOGNOME.Text = "BIANCHI"
+                                   cu.chkQuadroH.Checked = True
+                                   cu.cmdQuadroH.PerformClick()
+                                   cu.cmbAU001001.SelectedValue = "A" : cu.txtAU001004.Value = 700
+                                   cu.cmdNuovoModuloH.PerformClick()
+                                   cu.txtAU001004.Value = 300
+                                   cu.cmdOK.PerformClick()
+                               End Sub)
+                Return DialogResult.None
+            End Function)
+        Assert.Equal({"2|ROSSI|1", "3|BIANCHI|2"}, f.dsD.Tables("D").Select().Select(Function(x) CStr(x("PROGRESSIVO") & "|" & x("COGNOME") & "|" & x("NMODULIH"))))
+        Assert.Equal({"2|1|500", "3|1|700", "3|2|300"}, f.dsH.Tables("H").Select("", "PROGRESSIVO, MODULO").Select(Function(x) CStr(x("PROGRESSIVO") & "|" & x("MODULO") & "|" & x("AU001004"))))
     End Sub
 End Class

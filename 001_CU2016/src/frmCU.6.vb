@@ -134,10 +134,9 @@ Partial Public Class frmCU
         ' Saving the same module twice therefore replaces its records instead of adding a second
         ' set.
         frmModello.EliminaRecordH(ProgressivoCU, (udNModuliH.Value))
-        ' The new recipient is numbered one past the current row count of rptcD. For example, 5
-        ' rows give number 6.
+        ' The new recipient takes the next free progressive.
         If ProgressivoCU = 0 Then
-            ProgressivoCU = frmModello.rptcD.RowCount + 1
+            ProgressivoCU = frmModello.ProgressivoLibero()
             ' The row is added to the table before its fields are filled. BeginEdit and EndEdit
             ' group the assignments into one edit.
             Dim RwD As DataRow = frmModello.dsD.Tables("D").NewRow
@@ -178,6 +177,8 @@ Partial Public Class frmCU
             RwD.Item("PROTOCOLLO_SOST_ANN") = Dato(29)
             RwD.Item("PROTOCOLLO") = Dato(30)
             RwD.EndEdit()
+            ' The new row becomes the grid's current one, which Ok then overwrites.
+            frmModello.rptcD.Row = frmModello.rptcD.RowCount - 1
             Modifica = True
         End If
         frmModello.CreaRecordH(ProgressivoCU, (udNModuliH.Value))
@@ -257,7 +258,7 @@ EH:
         frmModello.EliminaRecordG2(ProgressivoCU, (udNModuliG.Value))
         frmModello.EliminaRecordG3(ProgressivoCU, (udNModuliG.Value))
         If ProgressivoCU = 0 Then
-            ProgressivoCU = frmModello.rptcD.RowCount + 1
+            ProgressivoCU = frmModello.ProgressivoLibero()
             Dim RwD As DataRow = frmModello.dsD.Tables("D").NewRow
             frmModello.dsD.Tables("D").Rows.Add(RwD)
             RwD.BeginEdit()
@@ -294,6 +295,7 @@ EH:
             RwD.Item("PROTOCOLLO_SOST_ANN") = Dato(29)
             RwD.Item("PROTOCOLLO") = Dato(30)
             RwD.EndEdit()
+            frmModello.rptcD.Row = frmModello.rptcD.RowCount - 1
             Modifica = True
         End If
         frmModello.CreaRecordG1(ProgressivoCU, (udNModuliG.Value))
@@ -327,6 +329,7 @@ EH:
         ' Deletes the displayed module's records before the remaining rows are renumbered.
         frmModello.EliminaRecordG1(ProgressivoCU, (udNModuliG.Value))
         frmModello.EliminaRecordG2(ProgressivoCU, (udNModuliG.Value))
+        frmModello.EliminaRecordG3(ProgressivoCU, (udNModuliG.Value))
         Dim bBs As New BindingSource
         bBs.DataSource = frmModello.dsG1
         bBs.DataMember = "G1"
@@ -347,7 +350,14 @@ EH:
         bBs1.Filter = "PROGRESSIVO =" & ProgressivoCU & ""
         Dim DRVG2 As DataRowView
         Dim i1 As Integer = 0
-        ' G2 rows are renumbered the same way, each with its own counter starting at 1.
+        ' G2 and then G3 rows are renumbered the same way, each from 1.
+        For i1 = 0 To bBs1.Count - 1
+            DRVG2 = bBs1.Item(i1)
+            DRVG2.BeginEdit()
+            DRVG2.Item("MODULO") = i1 + 1
+            DRVG2.EndEdit()
+        Next
+        bBs1 = New BindingSource With {.DataSource = frmModello.dsG3, .DataMember = "G3", .Filter = "PROGRESSIVO =" & ProgressivoCU}
         For i1 = 0 To bBs1.Count - 1
             DRVG2 = bBs1.Item(i1)
             DRVG2.BeginEdit()

@@ -43,6 +43,7 @@ Public Class CertificazioneTests
         prossimo.Focus()
     End Sub
 
+    ' Raises a control event as a key release or double-click does (OnKeyUp, OnDoubleClick).
     Private Shared Sub Evento(box As Control, metodo As String, e As EventArgs)
         GetType(Control).GetMethod(metodo, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, {e})
     End Sub

@@ -13,14 +13,8 @@ Public Class ImportaCSVTests
 
     ' As frmStart (culture, data file) and frmGestioneModello (a new model of type "0") do.
     Public Sub New()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
         Directory.CreateDirectory(Cartella)
-        Dim dati = TestData.NuovoFileDati()
-        CartellaDtb = dati.Percorso
-        ConnessioneVista = dati.Connessione
-        Base.ConnectionString = dati.Connessione
-        Base.CursorLocation = ADODB.CursorLocationEnum.adUseClient
-        Base.Open()
+        ApriProgramma()
         Modello = CU2016.My.MyProject.Forms.frmModello
         Modello.CreaColonne("0")
         Modello.RichiamaModelloEsistente(0)

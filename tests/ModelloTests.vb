@@ -1,52 +1,19 @@
 Imports CU2016
+Imports Tests.ModelloAltriTests
 
 ' The model window (frmModello) and the payee editor (frmCU): jobs J14-J20 and J33, through the
-' forms as the program opens them, on a fresh data file with one company.
+' forms as the program opens them (ModelloAltriTests.ApriModello), on a fresh data file with one
+' company.
 Public Class ModelloTests
     Implements IDisposable
 
-    Private Shared ReadOnly Forms As CU2016.My.MyProject.MyForms = CU2016.My.MyProject.Forms
-
-    ' The data file is left closed, as the other tests expect to find it.
+    ' After each test: every open form closed without its closing questions, and the data file.
     Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
         Base.Close()
     End Sub
-
-    ' A new ordinary model of a new company, opened by frmGestioneModello's "Modello" button as the
-    ' company list opens that form; the payees tab (which enables the list commands) is selected.
-    Private Shared Function ApriModello() As frmModello
-        ApriProgramma()
-        NuovaAzienda()
-        Forms.frmGestioneModello.Show()
-        Forms.frmGestioneModello.cmdModello.PerformClick()
-        Dim f = Forms.frmModello
-        Assert.True(f.Visible)
-        f.tabModello.SelectedIndex = 2
-        Return f
-    End Function
-
-    ' Closes the model window without the "Salvo le modifiche?" question and the form it leads to.
-    Private Shared Sub Chiudi(f As frmModello)
-        f.Dispose()
-        Forms.frmGestioneModello.Dispose()
-    End Sub
-
-    ' Clicks the command's item in the menu bar, as the user does.
-    Private Shared Sub Comando(f As frmModello, key As String)
-        Dim testo = f.uiCommandManagerStandard.Commands(key).Text
-        Voci(f.UiCommandBarMenu.Items).First(Function(v) v.Text = testo).PerformClick()
-    End Sub
-
-    Private Shared Iterator Function Voci(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
-        For Each v As ToolStripItem In items
-            Yield v
-            If TypeOf v Is ToolStripDropDownItem Then
-                For Each s In Voci(CType(v, ToolStripDropDownItem).DropDownItems)
-                    Yield s
-                Next
-            End If
-        Next
-    End Function
 
     ' Every dialog answered Yes (an error report answered otherwise would end the program).
     Private Shared Function Dialoghi(azione As Action) As List(Of String)
@@ -58,10 +25,10 @@ Public Class ModelloTests
         cu.BeginInvoke(Sub() cu.cmdOK.PerformClick())
     End Sub
 
-    ' Adds a payee by "Nuovo Rigo" and frmCU's Ok with full personal data, optionally a section G
-    ' module (DB001001 1000) and a section H module (AU001001 "A", AU001004 500); every check is
-    ' answered Yes. Returns the dialogs seen after frmCU itself.
-    Private Shared Function NuovoPercipiente(f As frmModello, cf As String, cognome As String, Optional g As Boolean = False, Optional h As Boolean = False) As List(Of String)
+    ' Adds a payee by "Nuovo Rigo" and frmCU's Ok with full personal data (no check fires for it),
+    ' optionally a section G module (DB001001 1000) and a section H module (AU001001 "A", AU001004
+    ' 500); every check is answered Yes. Returns the dialogs seen after frmCU itself.
+    Private Shared Function PercipienteCompleto(f As frmModello, cf As String, cognome As String, Optional g As Boolean = False, Optional h As Boolean = False) As List(Of String)
         Return ConDialoghi(Sub() Comando(f, "cmdInserisci"),
             Function(d, t)
                 Dim cu = TryCast(d, frmCU)
@@ -76,18 +43,6 @@ Public Class ModelloTests
             End Function).Skip(1).ToList()
     End Function
 
-    ' The rows of a table of the data file, each as its field values.
-    Private Shared Function Righe(tabella As String) As List(Of Dictionary(Of String, Object))
-        Dim rs As New ADODB.Recordset, r As New List(Of Dictionary(Of String, Object))
-        rs.Open("SELECT * FROM " & tabella, Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
-        Do While Not rs.EOF
-            r.Add(rs.Fields.Cast(Of ADODB.Field).ToDictionary(Function(c) c.Name, Function(c) c.Value))
-            rs.MoveNext()
-        Loop
-        rs.Close()
-        Return r
-    End Function
-
     Private Shared Function Griglia(f As frmModello, colonna As String) As List(Of String)
         Return Enumerable.Range(0, f.rptcD.RowCount).Select(
             Function(i)
@@ -99,7 +54,6 @@ Public Class ModelloTests
     <Fact>
     Public Sub J14_QuadroCTConCodiceDiversoOSezioniAeBInsiemeNonSiSalva()
         Dim f = ApriModello()
-        f.txtDATAFIRMA.Text = "11/02/2016"
         f.chkFISCONLINE.Checked = True
         f.txtCTCF.Text = "VRDLGU75B02F205A"
         Dim visti = Dialoghi(Sub() Comando(f, "cmdSalva"))
@@ -112,15 +66,13 @@ Public Class ModelloTests
         f.txtINTCF.Text = ""
         Assert.Empty(Dialoghi(Sub() Comando(f, "cmdSalva")))
         Assert.Single(Righe("CT"))
-        Chiudi(f)
     End Sub
 
     <Fact>
     Public Sub J15_SalvaScriveIlModelloCheSiRichiamaEAzzeraInviato()
         Dim f = ApriModello()
-        NuovoPercipiente(f, "VRDLGU75B02F205A", "VERDI", g:=True, h:=True)
+        PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI", g:=True, h:=True)
         f.txtDATAIMPEGNO.Text = "10/02/2016"
-        f.txtDATAFIRMA.Text = "11/02/2016"
         f.chkFISCONLINE.Checked = True
         f.txtCTCF.Text = "RSSMRA80A01H501U"
         Assert.Empty(Dialoghi(Sub() Comando(f, "cmdSalva")))
@@ -136,9 +88,9 @@ Public Class ModelloTests
         Next
         Assert.Equal(1000D, CDec(Righe("G1").Single()("DB001001")))
         Assert.Equal(500.0, CDbl(Righe("H").Single()("AU001004")))
-        Chiudi(f)
 
         ' Read back as frmGestioneModello opens an existing model.
+        f.Dispose()
         Dim r = Forms.frmModello
         Assert.Empty(Dialoghi(Sub()
                                      r.CreaColonne("0")
@@ -149,20 +101,18 @@ Public Class ModelloTests
         Assert.True(r.chkFISCONLINE.Checked)
         Assert.Equal({"VERDI"}, Griglia(r, "COGNOME"))
         Assert.Equal({1, 1, 1, 1}, {r.dsG1.Tables("G1").Rows.Count, r.dsG2.Tables("G2").Rows.Count, r.dsG3.Tables("G3").Rows.Count, r.dsH.Tables("H").Rows.Count})
-        Chiudi(r)
     End Sub
 
     <Fact>
     Public Sub J16_NuovoPercipienteConIModuliGEH()
         Dim f = ApriModello()
-        Dim visti = NuovoPercipiente(f, "VRDLGU75B02F205A", "VERDI", g:=True, h:=True)
+        Dim visti = PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI", g:=True, h:=True)
         Assert.DoesNotContain(visti, Function(v) Not v.StartsWith("Controllo|"))
         Assert.Equal({"VERDI"}, Griglia(f, "COGNOME"))
         Assert.Equal({"1", "VRDLGU75B02F205A", "True", "True", "1", "1"}, {"PROGRESSIVO", "CF", "QUADROG", "QUADROH", "NMODULIG", "NMODULIH"}.Select(Function(c) Griglia(f, c).Single()))
         For Each t In {f.dsG1.Tables("G1"), f.dsG2.Tables("G2"), f.dsG3.Tables("G3"), f.dsH.Tables("H")}
             Assert.Equal({"1|1|VRDLGU75B02F205A"}, t.Rows.Cast(Of DataRow).Select(Function(x) x("PROGRESSIVO") & "|" & x("MODULO") & "|" & x("CF")))
         Next
-        Chiudi(f)
     End Sub
 
     <Fact>
@@ -185,14 +135,13 @@ Public Class ModelloTests
         Assert.True(aperto)
         Assert.Equal({"Certificazione Unica 2016|", "Controllo|Campo 1 - Codice Fiscale obbligatorio.", "Controllo|Campo 3 - Nome obbligatorio. Continuare?"}, visti.Take(3))
         Assert.Equal({"VRDLGU75B02F205A|True"}, {Griglia(f, "CF").Single() & "|" & Griglia(f, "DatoAnomalo").Single()})
-        Chiudi(f)
     End Sub
 
     <Fact>
     Public Sub J17_ModificaApreIlRigoEOkLoSovrascrive()
         Dim f = ApriModello()
-        NuovoPercipiente(f, "VRDLGU75B02F205A", "VERDI")
-        NuovoPercipiente(f, "BNCLRA85C45H501Z", "BIANCHI", h:=True)
+        PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")
+        PercipienteCompleto(f, "BNCLRA85C45H501Z", "BIANCHI", h:=True)
         Dim letti As New List(Of String)
         Dim leggi = Function(cu As frmCU) cu.txtCF.Text & " " & cu.txtCOGNOME.Text & " " & cu.cmbSESSO.SelectedValue & " " & cu.txtAU001004.Value
         f.rptcD.Row = 1
@@ -219,15 +168,14 @@ Public Class ModelloTests
         Assert.Equal({"VERDI", "BIANCHINI"}, Griglia(f, "COGNOME"))
         Assert.Equal({"1", "2"}, Griglia(f, "PROGRESSIVO"))
         Assert.Equal({"2|1|500"}, f.dsH.Tables("H").Select().Select(Function(x) x("PROGRESSIVO") & "|" & x("MODULO") & "|" & x("AU001004")))
-        Chiudi(f)
     End Sub
 
     <Fact>
     Public Sub J18_EliminaUnRigoConIModuliPoiTuttoLElenco()
         Dim f = ApriModello()
-        NuovoPercipiente(f, "VRDLGU75B02F205A", "VERDI", h:=True)
-        NuovoPercipiente(f, "BNCLRA85C45H501Z", "BIANCHI", h:=True)
-        NuovoPercipiente(f, "RSSMRA80A01H501U", "ROSSI")
+        PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI", h:=True)
+        PercipienteCompleto(f, "BNCLRA85C45H501Z", "BIANCHI", h:=True)
+        PercipienteCompleto(f, "RSSMRA80A01H501U", "ROSSI")
         f.rptcD.Row = 0
         Assert.Equal({"Eliminazione percipienti|Confermi la cancellazione del rigo?"}, Dialoghi(Sub() Comando(f, "cmdElimina")))
         Assert.Equal({"BIANCHI", "ROSSI"}, Griglia(f, "COGNOME"))
@@ -235,34 +183,30 @@ Public Class ModelloTests
         Assert.Equal({"Eliminazione percipienti|Verranno cancellati tutti i percipienti e le loro certificazioni. Continuare?"}, Dialoghi(Sub() Comando(f, "cmdEliminaQuadro")))
         Assert.Equal(0, f.rptcD.RowCount)
         Assert.Empty(f.dsH.Tables("H").Select())
-        Chiudi(f)
     End Sub
 
     <Fact>
     Public Sub J19_FiltroETarghettaAnomalie()
         Dim f = ApriModello()
-        NuovoPercipiente(f, "VRDLGU75B02F205A", "VERDI")
+        PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")
         Assert.False(f.lblAnamalieDettagli.Visible)
-        NuovoPercipiente(f, "BNCLRA85C45H501Z", "BIANCHI", g:=True)
+        PercipienteCompleto(f, "BNCLRA85C45H501Z", "BIANCHI", g:=True)
         Assert.True(f.lblAnamalieDettagli.Visible)
         f.txtFiltro.Text = "bianc"
         Assert.Equal({"BIANCHI"}, Griglia(f, "COGNOME"))
         f.txtFiltro.Text = ""
         Assert.Equal({"VERDI", "BIANCHI"}, Griglia(f, "COGNOME"))
-        Chiudi(f)
     End Sub
 
     <Fact>
     Public Sub J20_StampaElencoApreLAnteprimaDeiPercipienti()
         Dim f = ApriModello()
-        NuovoPercipiente(f, "VRDLGU75B02F205A", "VERDI")
+        PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")
         Assert.Empty(Dialoghi(Sub() Comando(f, "cmdStampaLista")))
         Dim anteprima = Application.OpenForms.OfType(Of frmPrintPreview).Single()
         Assert.Equal(f.Text, anteprima.Text)
         ' One landscape A4 page.
         Dim pagine = anteprima.Controls(0).Controls.OfType(Of PictureBox).Select(Function(p) p.Image.Size)
         Assert.Equal({New Size(1169, 827)}, pagine)
-        anteprima.Dispose()
-        Chiudi(f)
     End Sub
 End Class

@@ -35,17 +35,7 @@ Public Class AbacoTests
         frm.CreaColonne("0")
         frm.RichiamaModelloEsistente(0)
         frm.Show()
-        Dim voce = Barre(frm).SelectMany(Function(t) Voci(t.Items)).First(Function(v) v.Text = "Importa percipienti quadro H da Abaco Enterprise")
-        Assert.True(voce.Enabled)
-        Return (frm, ConDialoghi(Sub() voce.PerformClick()))
-    End Function
-
-    Private Shared Function Barre(c As Control) As IEnumerable(Of ToolStrip)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) If(TypeOf x Is ToolStrip, {CType(x, ToolStrip)}, Barre(x)))
-    End Function
-
-    Private Shared Function Voci(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
-        Return items.Cast(Of ToolStripItem).SelectMany(Function(v) {v}.Concat(If(TypeOf v Is ToolStripDropDownItem, Voci(CType(v, ToolStripDropDownItem).DropDownItems), {})))
+        Return (frm, ConDialoghi(Sub() ModelloAltriTests.Comando(frm, "cmdImportDaAbaco")))
     End Function
 
     <Fact>

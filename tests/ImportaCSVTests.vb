@@ -30,9 +30,8 @@ Public Class ImportaCSVTests
     ' gets DaAprire (to open) or the offered name in Cartella (to save); messages OK, errors Yes.
     ' ConDialoghi answers a dialog object once: one save and one open per frmImportaCSV.
     Private Function ConImportaCSV(passi As Action(Of frmImportaCSV)) As List(Of String)
-        Dim comando = Voci(Modello).First(Function(v) v.Text = "Importa Percipienti da File CSV")
         Dim errore As Exception = Nothing
-        Dim visti = ConDialoghi(Sub() comando.PerformClick(),
+        Dim visti = ConDialoghi(Sub() ModelloAltriTests.Comando(Modello, "cmdImportCSV"),
             Function(f, testo)
                 Dim csv = TryCast(f, frmImportaCSV)
                 If csv IsNot Nothing Then
@@ -60,22 +59,6 @@ Public Class ImportaCSVTests
 
     Private Shared Function Campo(o As Object, t As Type, nome As String) As Object
         Return t.GetField(nome, BindingFlags.Instance Or BindingFlags.NonPublic)?.GetValue(o)
-    End Function
-
-    Private Shared Function Voci(c As Control) As IEnumerable(Of ToolStripItem)
-        Dim tutte As New List(Of ToolStripItem)
-        Dim aggiungi As Action(Of ToolStripItemCollection) =
-            Sub(items)
-                For Each i As ToolStripItem In items
-                    tutte.Add(i)
-                    If TypeOf i Is ToolStripDropDownItem Then aggiungi(DirectCast(i, ToolStripDropDownItem).DropDownItems)
-                Next
-            End Sub
-        If TypeOf c Is ToolStrip Then aggiungi(DirectCast(c, ToolStrip).Items)
-        For Each figlio As Control In c.Controls
-            tutte.AddRange(Voci(figlio))
-        Next
-        Return tutte
     End Function
 
     ' Writes the sample file of the checked option, then adds rows to it: each row sets the common

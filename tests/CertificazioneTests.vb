@@ -6,10 +6,7 @@ Public Class CertificazioneTests
     Implements IDisposable
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
-        Base.Close()
+        ChiudiProgramma()
     End Sub
 
     ' Opens frmCU by "Nuovo Rigo" on a new model, runs passi on it once shown, then leaves it by

@@ -23,10 +23,7 @@ Public Class ModelloAltriTests
 
     ' After each test: every open form closed without its closing questions, and the data file.
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
-        Base.Close()
+        ChiudiProgramma()
     End Sub
 
     ' Clicks the command's item in the menu bar, as the user does.

@@ -9,10 +9,7 @@ Public Class ModelloTests
 
     ' After each test: every open form closed without its closing questions, and the data file.
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
-        Base.Close()
+        ChiudiProgramma()
     End Sub
 
     ' Every dialog answered Yes (an error report answered otherwise would end the program).

@@ -10,13 +10,10 @@ Public Class TelematicoTests
     Private ReadOnly Cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
     Private ReadOnly Cartella As String = IO.Path.Combine(IO.Path.GetTempPath(), "CU2016-file-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly Aperti As New List(Of Form)
-    Private Cn As ADODB.Connection
 
     Public Sub New()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
-        Threading.Thread.CurrentThread.CurrentCulture.DateTimeFormat.DateSeparator = "/"
         IO.Directory.CreateDirectory(Cartella)
-        FileDati()
+        ApriProgramma()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -24,22 +21,12 @@ Public Class TelematicoTests
             f.Dispose()
         Next
         Threading.Thread.CurrentThread.CurrentCulture = Cultura
-        Cn.Close()
-    End Sub
-
-    ' A fresh data file, opened as the program's Base (what frmStart does).
-    Private Sub FileDati()
-        Dim dati = NuovoFileDati()
-        Cn = New ADODB.Connection With {.ConnectionString = dati.Connessione}
-        Cn.Open()
-        basModulo.Base = Cn
-        basModulo.CartellaDtb = dati.Percorso
-        basModulo.ConnessioneVista = dati.Connessione
+        ChiudiBase()
     End Sub
 
     Private Function Aggiungi(tabella As String, ParamArray campi() As Object) As ADODB.Recordset
         Dim rs As New ADODB.Recordset
-        rs.Open("SELECT * FROM " & tabella, Cn, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
+        rs.Open("SELECT * FROM " & tabella, Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
         rs.AddNew()
         For i = 0 To campi.Length - 1 Step 2
             rs.Fields(campi(i)).Value = campi(i + 1)
@@ -51,7 +38,7 @@ Public Class TelematicoTests
     Private Function Leggi(sql As String) As List(Of Dictionary(Of String, Object))
         Dim righe As New List(Of Dictionary(Of String, Object))
         Dim rs As New ADODB.Recordset
-        rs.Open(sql, Cn, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
+        rs.Open(sql, Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
         While Not rs.EOF
             Dim r As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
             For Each c As ADODB.Field In rs.Fields
@@ -172,7 +159,7 @@ Public Class TelematicoTests
         Righe(f).Single().Cells(0).Value = True
         CreaFile(f)
         Dim percorso = IO.Directory.GetFiles(Cartella).Single()
-        FileDati()
+        ApriProgramma()
 
         Importa(percorso)
 

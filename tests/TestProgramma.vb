@@ -24,6 +24,14 @@ Public Module TestProgramma
         Return dati.Percorso
     End Function
 
+    ''' <summary>After a test: every open form disposed (no closing questions), then the data file.</summary>
+    Public Sub ChiudiProgramma()
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        ChiudiBase()
+    End Sub
+
     ''' <summary>Closes basModulo.Base when a test left it open, as it is before frmStart opens it.</summary>
     Public Sub ChiudiBase()
         Try

@@ -1,5 +1,5 @@
-' Stand-in for classic ADO (ADODB: Connection, Recordset, Fields, the cursor/lock enums) as the
-' three parts use it against the Jet file Dati2016.mdb. It hands on to SQLite through
+' Stand-in for classic ADO (ADODB: Connection, Recordset, Fields, Command and Parameters, the enums)
+' as the three parts use it against the Jet file Dati2016.mdb. It hands on to SQLite through
 ' Mono.Data.Sqlite: the file comes from "Data Source=" of the Jet connection string, recordsets
 ' are client-side (every row read at Open), rows added or edited are written back on Update, and
 ' the few Access SQL forms the code sends are translated.
@@ -32,6 +32,15 @@ Namespace ADODB
 
     Public Enum CommandTypeEnum
         adCmdText = 1
+    End Enum
+
+    Public Enum DataTypeEnum
+        adInteger = 3
+        adVarWChar = 202
+    End Enum
+
+    Public Enum ParameterDirectionEnum
+        adParamInput = 1
     End Enum
 
     ' ADO's enum members, bare as VB6 saw them (frmSceltaModello names them so). A project import
@@ -91,11 +100,17 @@ Namespace ADODB
             Return Regex.Replace(sql, "#(\d{1,2})/(\d{1,2})/(\d{4})#", Function(d) "'" & New Date(CInt(d.Groups(3).Value), CInt(d.Groups(1).Value), CInt(d.Groups(2).Value)).ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "'")
         End Function
 
-        Friend Function Command(ByVal sql As String) As SqliteCommand
+        ' values: a Command's parameters, for its unnamed ? placeholders in order.
+        Friend Function Command(ByVal sql As String, Optional ByVal values As List(Of Parameter) = Nothing) As SqliteCommand
             If Db Is Nothing Then Throw AdoError(3709, "The connection cannot be used to perform this operation. It is either closed or invalid in this context.")
             Dim cmd As SqliteCommand = Db.CreateCommand()
             cmd.CommandText = sql
             cmd.CommandTimeout = CommandTimeout
+            If values IsNot Nothing Then
+                For Each p As Parameter In values
+                    cmd.Parameters.Add(New SqliteParameter With {.Value = p.Value})
+                Next
+            End If
             Return cmd
         End Function
 
@@ -116,9 +131,15 @@ Namespace ADODB
         Private Sizes As List(Of Integer)
         Private FieldList As Fields
 
-        Public Sub Open(ByVal Source As Object, ByVal ActiveConnection As Connection, Optional ByVal CursorType As CursorTypeEnum = CursorTypeEnum.adOpenUnspecified, Optional ByVal LockType As LockTypeEnum = -1, Optional ByVal Options As Integer = -1)
+        ' Source is SQL text or a Command, whose ? placeholders take its parameters' values in order.
+        Public Sub Open(ByVal Source As Object, Optional ByVal ActiveConnection As Connection = Nothing, Optional ByVal CursorType As CursorTypeEnum = CursorTypeEnum.adOpenUnspecified, Optional ByVal LockType As LockTypeEnum = -1, Optional ByVal Options As Integer = -1)
             If Data IsNot Nothing Then Throw Connection.AdoError(3705, "Operation is not allowed when the object is open.")
             RowIds.Clear()
+            Dim adoCommand As Command = TryCast(Source, Command)
+            If adoCommand IsNot Nothing Then
+                If ActiveConnection Is Nothing Then ActiveConnection = adoCommand.ActiveConnection
+                Source = adoCommand.CommandText
+            End If
             Dim sql As String = Connection.Sqlite(CStr(Source))
             If sql.StartsWith("[") Then sql = "SELECT * FROM " & sql
             ' A one-table query without grouping can be written back: its rows carry their rowid.
@@ -131,7 +152,7 @@ Namespace ADODB
             Dim first As Integer = If(Table Is Nothing, 0, 1)
             Dim t As New DataTable()
             Dim sz As New List(Of Integer)
-            Using cmd As SqliteCommand = ActiveConnection.Command(sql), r As SqliteDataReader = cmd.ExecuteReader()
+            Using cmd As SqliteCommand = ActiveConnection.Command(sql, adoCommand?.Parameters.List), r As SqliteDataReader = cmd.ExecuteReader()
                 For i As Integer = first To r.FieldCount - 1
                     Dim name As String = r.GetName(i), n As Integer = 1
                     While t.Columns.Contains(name)
@@ -226,7 +247,8 @@ Namespace ADODB
             Pos = Data.Rows.Count - 1
             IsNew = True
             If AutoId IsNot Nothing Then
-                Using cmd As SqliteCommand = Conn.Command("SELECT MAX(IFNULL((SELECT seq FROM sqlite_sequence WHERE name='" & Table & "'), 0), IFNULL((SELECT MAX(rowid) FROM [" & Table & "]), 0)) + 1")
+                Using cmd As SqliteCommand = Conn.Command("SELECT MAX(IFNULL((SELECT seq FROM sqlite_sequence WHERE name=@t), 0), IFNULL((SELECT MAX(rowid) FROM [" & Table & "]), 0)) + 1")
+                    cmd.Parameters.Add(New SqliteParameter("@t", Table))
                     SetValue(Data.Columns.IndexOf(AutoId), cmd.ExecuteScalar())
                 End Using
             End If
@@ -245,7 +267,8 @@ Namespace ADODB
                 If IsNew Then
                     cmd.CommandText = "INSERT INTO [" & Table & "] " & If(names.Count = 0, "DEFAULT VALUES", "(" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", cmd.Parameters.Cast(Of SqliteParameter).Select(Function(p) p.ParameterName)) & ")")
                 Else
-                    cmd.CommandText = "UPDATE [" & Table & "] SET " & String.Join(", ", names.Select(Function(n, k) n & "=@p" & k)) & " WHERE rowid=" & RowIds(Pos)
+                    cmd.CommandText = "UPDATE [" & Table & "] SET " & String.Join(", ", names.Select(Function(n, k) n & "=@p" & k)) & " WHERE rowid=@id"
+                    cmd.Parameters.Add(New SqliteParameter("@id", RowIds(Pos)))
                 End If
                 cmd.ExecuteNonQuery()
             End Using
@@ -289,6 +312,32 @@ Namespace ADODB
         Friend Function DefinedSize(ByVal i As Integer) As Integer
             Return Sizes(i)
         End Function
+    End Class
+
+    Public Class Command
+        Public Property ActiveConnection As Connection
+        Public Property CommandText As String = ""
+        Public ReadOnly Property Parameters As New Parameters
+
+        Public Function CreateParameter(ByVal Name As String, ByVal Type As DataTypeEnum, ByVal Direction As ParameterDirectionEnum, ByVal Size As Integer, ByVal Value As Object) As Parameter
+            Return New Parameter With {.Name = Name, .Type = Type, .Direction = Direction, .Size = Size, .Value = Value}
+        End Function
+    End Class
+
+    Public Class Parameters
+        Friend ReadOnly List As New List(Of Parameter)
+
+        Public Sub Append(ByVal [Object] As Parameter)
+            List.Add([Object])
+        End Sub
+    End Class
+
+    Public Class Parameter
+        Public Property Name As String
+        Public Property Type As DataTypeEnum
+        Public Property Direction As ParameterDirectionEnum
+        Public Property Size As Integer
+        Public Property Value As Object
     End Class
 
     Public Class Fields

@@ -35,10 +35,10 @@ Public Class TelematicoTests
         Return rs
     End Function
 
-    Private Function Leggi(sql As String) As List(Of Dictionary(Of String, Object))
+    Private Function Leggi(sql As String, ParamArray valori() As Object) As List(Of Dictionary(Of String, Object))
         Dim righe As New List(Of Dictionary(Of String, Object))
         Dim rs As New ADODB.Recordset
-        rs.Open(sql, Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
+        rs.Open(Comando(sql, valori), , ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
         While Not rs.EOF
             Dim r As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
             For Each c As ADODB.Field In rs.Fields
@@ -53,7 +53,7 @@ Public Class TelematicoTests
 
     ' A company with one model: CT, payee 1 with a G module, payee 2 with an H module.
     Private Function Modello(Optional codiceAz As String = "1", Optional cf As String = "01234567890", Optional inviato As Boolean = False) As Long
-        If Leggi("SELECT CF FROM AB_AZIENDE WHERE CodiceAz='" & codiceAz & "'").Count = 0 Then
+        If Leggi("SELECT CF FROM AB_AZIENDE WHERE CodiceAz=?", codiceAz).Count = 0 Then
             Aggiungi("AB_AZIENDE", "CodiceAz", codiceAz, "CF", cf, "Persona", False, "RS", "ALFA SRL", "COMUNE", "ROMA",
                      "PR", "RM", "CAP", "00100", "INDIRIZZO", "VIA DEL CORSO 1", "EMAIL", "info@alfa.it", "INTCF", "").Close()
         End If
@@ -127,7 +127,7 @@ Public Class TelematicoTests
         Assert.All(record, Sub(r) Assert.Equal(1898, r.Length))
         ' Z: B, C, D, G and H records, nine digits each from column 16.
         Assert.Equal("000000001000000001000000002000000001000000001", record.Last().Substring(15, 45))
-        Assert.Equal(True, Leggi("SELECT INVIATO FROM AB_FRONTESPIZIO WHERE ID=" & id).Single()("INVIATO"))
+        Assert.Equal(True, Leggi("SELECT INVIATO FROM AB_FRONTESPIZIO WHERE ID=?", id).Single()("INVIATO"))
         Assert.Empty(Righe(f))
     End Sub
 
@@ -167,10 +167,10 @@ Public Class TelematicoTests
         Assert.Equal("01234567890 ALFA SRL ROMA", String.Join(" ", azienda("CF"), azienda("RS"), azienda("COMUNE")))
         Dim id = Leggi("SELECT ID FROM AB_FRONTESPIZIO").Single()("ID")
         Assert.Equal("RSSMRA80A01H501U BNCLRA75B41F205X",
-                     String.Join(" ", Leggi("SELECT CF FROM D WHERE ID=" & id & " ORDER BY PROGRESSIVO").Select(Function(r) r("CF"))))
-        Dim g = Leggi("SELECT * FROM G1 WHERE ID=" & id).Single()
+                     String.Join(" ", Leggi("SELECT CF FROM D WHERE ID=? ORDER BY PROGRESSIVO", id).Select(Function(r) r("CF"))))
+        Dim g = Leggi("SELECT * FROM G1 WHERE ID=?", id).Single()
         Assert.Equal("RSSMRA80A01H501U 20000,5 01/01/2015", String.Join(" ", g("CF"), g("DB001001"), g("DB001008")))
-        Dim h = Leggi("SELECT * FROM H WHERE ID=" & id).Single()
+        Dim h = Leggi("SELECT * FROM H WHERE ID=?", id).Single()
         Assert.Equal("BNCLRA75B41F205X 1500", String.Join(" ", h("CF"), h("AU001004")))
     End Sub
 

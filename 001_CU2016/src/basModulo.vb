@@ -135,19 +135,22 @@ Module basModulo
         Return DatoComune(Comune, "CodiceFiscale")
     End Function
 
-    ' _Comuni is read whole and the name compared here, so no value goes into the SQL text.
     Private Function DatoComune(ByVal Comune As String, ByVal Campo As String) As String
         Dim Rs As New ADODB.Recordset
         DatoComune = ""
-        Rs.Open("SELECT Comune, CodiceFiscale, Provincia FROM _Comuni", Base, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
-        Do While Not Rs.EOF
-            If StrComp(Rs.Fields("Comune").Value & "", Trim(Comune), CompareMethod.Text) = 0 Then
-                DatoComune = Rs.Fields(Campo).Value & ""
-                Exit Do
-            End If
-            Rs.MoveNext()
-        Loop
+        Rs.Open(Comando("SELECT Comune, CodiceFiscale, Provincia FROM _Comuni WHERE Comune=?", Trim(Comune)), , ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
+        If Not Rs.EOF Then DatoComune = Rs.Fields(Campo).Value & ""
         Rs.Close()
+    End Function
+
+    ' A Command on Base for SQL whose ? placeholders take Valori in order.
+    Public Function Comando(ByVal Sql As String, ByVal ParamArray Valori() As Object) As ADODB.Command
+        Dim Cmd As New ADODB.Command With {.ActiveConnection = Base, .CommandText = Sql}
+        For Each Valore As Object In Valori
+            Dim Testo As Boolean = TypeOf Valore Is String
+            Cmd.Parameters.Append(Cmd.CreateParameter("", If(Testo, ADODB.DataTypeEnum.adVarWChar, ADODB.DataTypeEnum.adInteger), ADODB.ParameterDirectionEnum.adParamInput, If(Testo, Math.Max(Len(Valore), 1), 0), Valore))
+        Next
+        Return Cmd
     End Function
 
     ''' <summary>

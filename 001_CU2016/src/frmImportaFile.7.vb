@@ -61,9 +61,7 @@ Partial Public Class frmImportaFile
 
         For Each Tabella As String In New String() {"G1", "G2", "G3"}
             rec = New ADODB.Recordset
-            rec.Open("SELECT * FROM " & Tabella & " WHERE ID=" & ID & _
-                   " AND PROGRESSIVO=" & sgProgressivo & " AND MODULO=" & sgModulo & "", _
-                   basModulo.Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockPessimistic)
+            rec.Open(Comando("SELECT * FROM " & Tabella & " WHERE ID=? AND PROGRESSIVO=? AND MODULO=?", ID, sgProgressivo, sgModulo), , ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockPessimistic)
             ' A new row starts with "" for text, 0 for amounts and False for flags.
             If rec.EOF Then
                 If Tabella = "G1" Then NuovoModulo = True
@@ -89,9 +87,7 @@ Partial Public Class frmImportaFile
         Next
 
         Dim recD As New ADODB.Recordset
-        recD.Open("SELECT * FROM D WHERE ID=" & ID & _
-                 " AND PROGRESSIVO=" & sgProgressivo & "", _
-                  basModulo.Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockPessimistic)
+        recD.Open(Comando("SELECT * FROM D WHERE ID=? AND PROGRESSIVO=?", ID, sgProgressivo), , ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockPessimistic)
         If recD.EOF = False Then
             recD.Fields("QUADROG").Value = True
             ' Counted once per module, though a module may run over several G records.

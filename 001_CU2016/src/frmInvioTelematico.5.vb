@@ -44,7 +44,7 @@ Partial Public Class frmInvioTelematico
 
         For Each ID As Long In Modelli
             Rs = New ADODB.Recordset
-            Rs.Open("SELECT * FROM AB_FRONTESPIZIO WHERE ID=" & ID, Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
+            Rs.Open(Comando("SELECT * FROM AB_FRONTESPIZIO WHERE ID=?", ID), , ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
             If Not Rs.EOF Then
                 Rs.Fields("INVIATO").Value = True
                 Rs.Update()
@@ -92,8 +92,8 @@ errCreaFileTelematico:
         Dim Campi As List(Of List(Of String))
         Dim Testa As String, CFSostituto As String, Progressivo As String
 
-        Rs.Open("SELECT AB_AZIENDE.*, AB_FRONTESPIZIO.* FROM AB_AZIENDE INNER JOIN AB_FRONTESPIZIO ON AB_AZIENDE.CodiceAz = AB_FRONTESPIZIO.CodiceAz " & _
-                "WHERE AB_FRONTESPIZIO.ID=" & ID, Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
+        Rs.Open(Comando("SELECT AB_AZIENDE.*, AB_FRONTESPIZIO.* FROM AB_AZIENDE INNER JOIN AB_FRONTESPIZIO ON AB_AZIENDE.CodiceAz = AB_FRONTESPIZIO.CodiceAz " & _
+                "WHERE AB_FRONTESPIZIO.ID=?", ID), , ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
         If Rs.EOF Then
             Rs.Close()
             Exit Sub
@@ -101,7 +101,7 @@ errCreaFileTelematico:
         CFSostituto = Rs.Fields("CF").Value & ""
         ScriviRecordBC(ID, Rs)
 
-        RsD.Open("SELECT * FROM D WHERE ID=" & ID & " ORDER BY PROGRESSIVO", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
+        RsD.Open(Comando("SELECT * FROM D WHERE ID=? ORDER BY PROGRESSIVO", ID), , ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
         While Not RsD.EOF
             If TotInvii > 0 And NRecordScritto >= LimiteRecordXFile Then
                 ChiudiFile()
@@ -128,13 +128,13 @@ errCreaFileTelematico:
 
             ' A G module is its G1 row with the G2 and G3 rows of the same module.
             RsM = New ADODB.Recordset
-            RsM.Open("SELECT * FROM G1 WHERE ID=" & ID & " AND PROGRESSIVO=" & Progressivo & " ORDER BY MODULO", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
+            RsM.Open(Comando("SELECT * FROM G1 WHERE ID=? AND PROGRESSIVO=? ORDER BY MODULO", ID, RsD.Fields("PROGRESSIVO").Value), , ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
             While Not RsM.EOF
                 Campi = New List(Of List(Of String))
                 AggiungiCampiCodice(Campi, RsM)
                 For Each Tabella As String In New String() {"G2", "G3"}
                     RsX = New ADODB.Recordset
-                    RsX.Open("SELECT * FROM " & Tabella & " WHERE ID=" & ID & " AND PROGRESSIVO=" & Progressivo & " AND MODULO=" & RsM.Fields("MODULO").Value, Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
+                    RsX.Open(Comando("SELECT * FROM " & Tabella & " WHERE ID=? AND PROGRESSIVO=? AND MODULO=?", ID, RsD.Fields("PROGRESSIVO").Value, RsM.Fields("MODULO").Value), , ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
                     If Not RsX.EOF Then AggiungiCampiCodice(Campi, RsX)
                     RsX.Close()
                 Next
@@ -144,7 +144,7 @@ errCreaFileTelematico:
             RsM.Close()
 
             RsM = New ADODB.Recordset
-            RsM.Open("SELECT * FROM H WHERE ID=" & ID & " AND PROGRESSIVO=" & Progressivo & " ORDER BY MODULO", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
+            RsM.Open(Comando("SELECT * FROM H WHERE ID=? AND PROGRESSIVO=? ORDER BY MODULO", ID, RsD.Fields("PROGRESSIVO").Value), , ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
             While Not RsM.EOF
                 Campi = New List(Of List(Of String))
                 AggiungiCampiCodice(Campi, RsM)
@@ -191,7 +191,7 @@ errCreaFileTelematico:
         Posiziona(B, 429, 8, Replace(Rs.Fields("DATAIMPEGNO").Value & "", "/", ""))
         ScriviRecord(B)
 
-        RsCT.Open("SELECT * FROM CT WHERE ID=" & ID, Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
+        RsCT.Open(Comando("SELECT * FROM CT WHERE ID=?", ID), , ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
         If Not RsCT.EOF Then
             AggiungiCampi(Campi, RsCT, "CT001002=CELLULARE CT001003=EMAIL CT002001=FISCONLINE CT002002=CODSEDEENTRATEL " & _
                           "CT003001=INTCF CT003002=INTCODSEDEENTRATEL CT003003=INTCELLULARE CT003004=INTEMAIL")

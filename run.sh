@@ -46,6 +46,9 @@ makedata() {
   if [ -d 001_CU2016/Dati/Modelli ] && [ ! -d "$dir/Modelli" ]; then cp -r 001_CU2016/Dati/Modelli "$dir/" ; fi
 }
 
+# stubs/rundll32.exe, the "Open with" the code falls back to for links and documents (README).
+export PATH="$ROOT/stubs:$PATH"
+
 case "${1:-}" in
   test)
     install

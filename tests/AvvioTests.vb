@@ -170,6 +170,34 @@ Public Class AvvioTests
         Assert.Equal(1, lista.rptcLista.RowCount)
     End Sub
 
+    ' The instructions and the FAQ are handed to the desktop's opener (here one that records them).
+    <Fact>
+    Public Sub IstruzioniEFaqPassateAllApertura()    ' J11
+        Dim cartella = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        Dim registro = IO.Path.Combine(cartella, "aperti.txt")
+        IO.File.WriteAllText(IO.Path.Combine(cartella, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$*"" >> " & registro & vbLf)
+        Process.Start("chmod", "+x " & IO.Path.Combine(cartella, "xdg-open")).WaitForExit()
+        Dim percorso = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", cartella & ":" & percorso)
+        Dim aperti = Function(n As Integer)
+                         Dim limite = Now.AddSeconds(20)
+                         Do Until IO.File.Exists(registro) AndAlso IO.File.ReadAllLines(registro).Length = n OrElse Now > limite
+                             Threading.Thread.Sleep(50)
+                         Loop
+                         Return IO.File.ReadAllLines(registro).Last()
+                     End Function
+        Try
+            Dim dati = ApriProgramma()
+            F.frmInputAzienda.Show()
+            Assert.Empty(ConDialoghi(Sub() F.frmInputAzienda.cmdIstruzioni_Ministeriali.PerformClick()))
+            Assert.Equal(IO.Path.Combine(IO.Path.GetDirectoryName(dati), "Modelli", "Pagine", "Istruzioni_CU_2016.pdf"), aperti(1))
+            Assert.Empty(ConDialoghi(Sub() F.frmInputAzienda.cmdFaq.PerformClick()))
+            Assert.Equal("http://www.produttore.example/prodotti/cu/faq.aspx", aperti(2))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", percorso)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ModelloNuovoOppureRichiamato()    ' J13
         ApriProgramma()

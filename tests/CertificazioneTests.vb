@@ -69,13 +69,13 @@ Public Class CertificazioneTests
                 cu.chkDC001008_3.Checked = True
                 cu.chkDC001007.Checked = True
                 letti.Add(cu.chkDC001008_3.Checked & " " & cu.chkDC001008_3.Enabled)
-                cu.txtDB001001.Value = 1000 : cu.txtANNOTAZIONI.Text = "UNO"
+                cu.txtDB001001.Value = 1000 : cu.txtANNOTAZIONI.Text = "UNO" : cu.txtDF001A59.Value = 469 : cu.txtDF001B58.Value = 468
                 cu.cmdNuovoModuloG.PerformClick()
                 cu.txtDB001001.Value = 2000 : cu.txtANNOTAZIONI.Text = "DUE"
                 cu.cmdNuovoModuloG.PerformClick()
                 letti.Add(CStr(cu.udNModuliG.Value))
                 cu.udNModuliG.Value = 1
-                letti.Add(cu.udNModuliG.Value & " " & cu.txtDB001001.Value & " " & cu.chkDC001007.Checked)
+                letti.Add(cu.udNModuliG.Value & " " & cu.txtDB001001.Value & " " & cu.chkDC001007.Checked & " " & cu.txtDF001A59.Value)
                 cu.cmdEliminaModuloG.PerformClick()
                 cu.udNModuliG.Value = 1
                 letti.Add(cu.udNModuliG.Maximum & " " & cu.txtDB001001.Value & " " & cu.txtANNOTAZIONI.Text)
@@ -84,7 +84,7 @@ Public Class CertificazioneTests
                         Select(Function(x) CStr(x.Table.TableName & "|" & x("PROGRESSIVO") & "|" & x("MODULO"))).ToArray()
                 End With
             End Sub)
-        Assert.Equal({"False False", "3", "1 1000 True", "2 2000 DUE"}, letti)
+        Assert.Equal({"False False", "3", "1 1000 True 469", "2 2000 DUE"}, letti)
         Assert.Equal({"G1|1|1", "G2|1|1", "G3|1|1"}, righe)
     End Sub
 
@@ -114,6 +114,20 @@ Public Class CertificazioneTests
             End Sub)
         Assert.Equal({"2 50", "1000 750", "2 300 50"}, letti)
         Assert.Equal({"1|1|50"}, righe)
+    End Sub
+
+    ' Self-employed "Dati Fiscali": each box of points 12-19 stands right under its own label.
+    <Fact>
+    Public Sub J31_IPunti12_19HannoIlCampoSottoLaPropriaEtichetta()
+        Dim scarti As New List(Of Integer)
+        SuNuovoRigo(
+            Sub(cu)
+                For n = 12 To 19
+                    Dim box = cu.Controls.Find("txtAU0010" & n, True).Single()
+                    scarti.Add(box.Top - box.Parent.Controls.OfType(Of Label).Single(Function(l) l.Text.StartsWith(n & " - ")).Bottom)
+                Next
+            End Sub)
+        Assert.All(scarti, Sub(s) Assert.InRange(s, 0, 5))
     End Sub
 
     <Fact>

@@ -109,7 +109,7 @@ Public Class ImportaCSVTests
     Public Sub DipendentiImportatiConImportiEAnomalie()
         Dim visti = ConImportaCSV(Sub(f)
                                       f.optQuadroG.Checked = True
-                                      DaAprire = ConRighe(f, "G_dipendenti.csv", Rossi.Append("DB001001=1234,56").ToArray(),
+                                      DaAprire = ConRighe(f, "G_dipendenti.csv", Rossi.Concat({"DB001001=1234,56", "DF001A59=469", "DF001B58=468"}).ToArray(),
                                                           Bianchi.Append("DB001001=500,5").ToArray())
                                       f.cmdImporta.PerformClick()
                                   End Sub)
@@ -119,6 +119,7 @@ Public Class ImportaCSVTests
         ' Bianchi has no 2015 municipality while DB001001 is not 0.
         Assert.Equal({True, False}, d.Select(Function(r) CBool(r("DatoAnomalo"))))
         Assert.Equal({500.5D, 1234.56D}, g1.Select(Function(r) CDec(r("DB001001"))))
+        Assert.Equal("469 468", String.Join(" ", Righe(Modello.dsG3)(1)("DF001A59"), Righe(Modello.dsG3)(1)("DF001B58")))
     End Sub
 
     <Fact>

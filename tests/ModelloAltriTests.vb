@@ -160,6 +160,17 @@ Public Class ModelloAltriTests
         Assert.True(Forms.frmGestioneModello.Visible)
     End Sub
 
+    ' "Invia file" answered Annulla keeps the model; leaving it later goes back to the company.
+    <Fact>
+    Public Sub J27_InviaFileAnnullatoPoiSceltaModelliTornaAllAzienda()
+        Dim f = ApriModello()
+        ConDialoghi(Sub() Comando(f, "cmdInviaFile"), DialogResult.Cancel)
+        Assert.True(f.Visible)
+        ConDialoghi(Sub() Comando(f, "cmdCambiaModello"), DialogResult.No)
+        Assert.True(Forms.frmGestioneModello.Visible)
+        Assert.False(Application.OpenForms.OfType(Of frmInvioTelematico).Any())
+    End Sub
+
     <Fact>
     Public Sub J28_InformazioniSuApreLaFinestra()
         Dim f = ApriModello()

@@ -58,7 +58,7 @@ Public Class TelematicoTests
                      "PR", "RM", "CAP", "00100", "INDIRIZZO", "VIA DEL CORSO 1", "EMAIL", "info@alfa.it", "INTCF", "").Close()
         End If
         Dim fr = Aggiungi("AB_FRONTESPIZIO", "CodiceAz", codiceAz, "TIPOINVIO", "0", "NG", 1, "NH", 1, "CT", True,
-                          "INVIATO", inviato, "FIRMA", True, "DATAFIRMA", "10/03/2016", "TIPO_IMPEGNO", "1")
+                          "INVIATO", inviato, "FIRMA", True, "DATAFIRMA", "10/03/2016", "TIPO_IMPEGNO", "2")
         Dim id = CLng(fr.Fields("ID").Value)
         fr.Close()
         Aggiungi("CT", "ID", id, "CodiceAz", codiceAz, "EMAIL", "ufficio.paghe@alfa-esempio.it", "FISCONLINE", True).Close()
@@ -71,6 +71,7 @@ Public Class TelematicoTests
             If g = "G1" Then
                 rs.Fields("DB001001").Value = 20000.5
                 rs.Fields("DB001008").Value = "01/01/2015"
+                rs.Fields("DB001006").Value = 365
                 rs.Update()
             End If
             rs.Close()
@@ -127,6 +128,7 @@ Public Class TelematicoTests
         Assert.All(record, Sub(r) Assert.Equal(1898, r.Length))
         ' Z: B, C, D, G and H records, nine digits each from column 16.
         Assert.Equal("000000001000000001000000002000000001000000001", record.Last().Substring(15, 45))
+        Assert.Contains("DB001006" & "365".PadLeft(16), record(4))     ' days, a whole number
         Assert.Equal(True, Leggi("SELECT INVIATO FROM AB_FRONTESPIZIO WHERE ID=?", id).Single()("INVIATO"))
         Assert.Empty(Righe(f))
     End Sub
@@ -169,7 +171,9 @@ Public Class TelematicoTests
         Assert.Equal("RSSMRA80A01H501U BNCLRA75B41F205X",
                      String.Join(" ", Leggi("SELECT CF FROM D WHERE ID=? ORDER BY PROGRESSIVO", id).Select(Function(r) r("CF"))))
         Dim g = Leggi("SELECT * FROM G1 WHERE ID=?", id).Single()
-        Assert.Equal("RSSMRA80A01H501U 20000,5 01/01/2015", String.Join(" ", g("CF"), g("DB001001"), g("DB001008")))
+        Assert.Equal("RSSMRA80A01H501U 20000,5 01/01/2015 365", String.Join(" ", g("CF"), g("DB001001"), g("DB001008"), g("DB001006")))
+        Dim fr = Leggi("SELECT * FROM AB_FRONTESPIZIO").Single()
+        Assert.Equal("2 True", fr("TIPO_IMPEGNO") & " " & fr("IMPEGNO"))
         Dim h = Leggi("SELECT * FROM H WHERE ID=?", id).Single()
         Assert.Equal("BNCLRA75B41F205X 1500", String.Join(" ", h("CF"), h("AU001004")))
     End Sub
@@ -177,12 +181,13 @@ Public Class TelematicoTests
     <Fact>
     Public Sub J9_UnFileDiTestoNonTelematicoERifiutato()
         Dim percorso = IO.Path.Combine(Cartella, "note.txt")
-        IO.File.WriteAllText(percorso, "Elenco della spesa" & vbCrLf)
+        IO.File.WriteAllText(percorso, "Buongiorno a tutti," & vbCrLf & "Cordiali saluti" & vbCrLf & "Distinti saluti" & vbCrLf)
 
         Dim dialoghi = Importa(percorso)
 
         Assert.Contains("Controllo file|Il file selezionato non è un file telematico della Certificazione Unica.", dialoghi)
         Assert.Empty(Leggi("SELECT CF FROM AB_AZIENDE"))
+        Assert.Empty(Leggi("SELECT ID FROM AB_FRONTESPIZIO"))
     End Sub
 
     <Fact>

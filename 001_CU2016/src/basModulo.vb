@@ -232,7 +232,8 @@ Module basModulo
         Frm.ShowDialog()
     End Sub
 
-    ''' <summary>Opens a link, mail address or file with the shell; if that fails, shows it.</summary>
+    ''' <summary>Opens a link, mail address or file with the shell; if that fails, with the system's
+    ''' "Open with" (rundll32), as frmAttivazioneLicenza.ApriLink does.</summary>
     Public Sub ApriLink(ByVal ILink As String)
         Dim myp As New Process
 
@@ -244,7 +245,9 @@ Module basModulo
             myp.StartInfo.UseShellExecute = True
             myp.Start()
         Catch ex As Exception
-            MsgBox(ILink, MsgBoxStyle.Information)
+            myp.StartInfo.FileName = "rundll32.exe"
+            myp.StartInfo.Arguments = "shell32.dll,OpenAs_RunDLL " & ILink
+            myp.Start()
         End Try
     End Sub
 

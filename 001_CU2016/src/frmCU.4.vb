@@ -1047,7 +1047,7 @@ Partial Public Class frmCU
             DF001B57 = txtDF001B57.Value
             DF001A58 = txtDF001A58.Value
             DF001B58 = txtDF001B58.Value
-            DF001A59 = txtDF001B58.Value
+            DF001A59 = txtDF001A59.Value
             DF001B59 = txtDF001B59.Value
             DF001860 = txtDF001860.Value
             DF001861 = txtDF001861.Value

@@ -587,7 +587,7 @@ Partial Public Class frmCU
             txtDF001B57.Value = 0
             txtDF001A58.Value = 0
             txtDF001B58.Value = 0
-            txtDF001B58.Value = 0
+            txtDF001A59.Value = 0
             txtDF001B59.Value = 0
             txtDF001860.Value = 0
             txtDF001861.Value = 0

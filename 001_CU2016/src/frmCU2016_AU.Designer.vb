@@ -261,7 +261,7 @@ Partial Public Class frmCU
         'txtAU001019
         '
         Me.txtAU001019.DecimalDigits = 2
-        Me.txtAU001019.Location = New System.Drawing.Point(542, 211)
+        Me.txtAU001019.Location = New System.Drawing.Point(542, 269)
         Me.txtAU001019.Name = "txtAU001019"
         Me.txtAU001019.Size = New System.Drawing.Size(171, 20)
         Me.txtAU001019.TabIndex = 26
@@ -284,7 +284,7 @@ Partial Public Class frmCU
         'txtAU001018
         '
         Me.txtAU001018.DecimalDigits = 2
-        Me.txtAU001018.Location = New System.Drawing.Point(365, 211)
+        Me.txtAU001018.Location = New System.Drawing.Point(365, 269)
         Me.txtAU001018.Name = "txtAU001018"
         Me.txtAU001018.Size = New System.Drawing.Size(171, 20)
         Me.txtAU001018.TabIndex = 24
@@ -307,7 +307,7 @@ Partial Public Class frmCU
         'txtAU001017
         '
         Me.txtAU001017.DecimalDigits = 2
-        Me.txtAU001017.Location = New System.Drawing.Point(188, 211)
+        Me.txtAU001017.Location = New System.Drawing.Point(188, 269)
         Me.txtAU001017.Name = "txtAU001017"
         Me.txtAU001017.Size = New System.Drawing.Size(171, 20)
         Me.txtAU001017.TabIndex = 22
@@ -330,7 +330,7 @@ Partial Public Class frmCU
         'txtAU001016
         '
         Me.txtAU001016.DecimalDigits = 2
-        Me.txtAU001016.Location = New System.Drawing.Point(11, 211)
+        Me.txtAU001016.Location = New System.Drawing.Point(11, 269)
         Me.txtAU001016.Name = "txtAU001016"
         Me.txtAU001016.Size = New System.Drawing.Size(171, 20)
         Me.txtAU001016.TabIndex = 20
@@ -353,7 +353,7 @@ Partial Public Class frmCU
         'txtAU001015
         '
         Me.txtAU001015.DecimalDigits = 2
-        Me.txtAU001015.Location = New System.Drawing.Point(541, 269)
+        Me.txtAU001015.Location = New System.Drawing.Point(541, 211)
         Me.txtAU001015.Name = "txtAU001015"
         Me.txtAU001015.Size = New System.Drawing.Size(171, 20)
         Me.txtAU001015.TabIndex = 34
@@ -376,7 +376,7 @@ Partial Public Class frmCU
         'txtAU001014
         '
         Me.txtAU001014.DecimalDigits = 2
-        Me.txtAU001014.Location = New System.Drawing.Point(364, 269)
+        Me.txtAU001014.Location = New System.Drawing.Point(364, 211)
         Me.txtAU001014.Name = "txtAU001014"
         Me.txtAU001014.Size = New System.Drawing.Size(171, 20)
         Me.txtAU001014.TabIndex = 32
@@ -399,7 +399,7 @@ Partial Public Class frmCU
         'txtAU001013
         '
         Me.txtAU001013.DecimalDigits = 2
-        Me.txtAU001013.Location = New System.Drawing.Point(187, 269)
+        Me.txtAU001013.Location = New System.Drawing.Point(187, 211)
         Me.txtAU001013.Name = "txtAU001013"
         Me.txtAU001013.Size = New System.Drawing.Size(171, 20)
         Me.txtAU001013.TabIndex = 30
@@ -422,7 +422,7 @@ Partial Public Class frmCU
         'txtAU001012
         '
         Me.txtAU001012.DecimalDigits = 2
-        Me.txtAU001012.Location = New System.Drawing.Point(10, 269)
+        Me.txtAU001012.Location = New System.Drawing.Point(10, 211)
         Me.txtAU001012.Name = "txtAU001012"
         Me.txtAU001012.Size = New System.Drawing.Size(171, 20)
         Me.txtAU001012.TabIndex = 28

@@ -132,7 +132,7 @@ Partial Public Class frmImportaFile
                                             If Trim(BDato(28)) = "" Then
                                                 BDato(28) = "1"
                                             End If
-                                            If IsNumeric(BDato(28)) Then
+                                            If Not IsNumeric(BDato(28)) Then
                                                 BDato(28) = "1"
                                             End If
 

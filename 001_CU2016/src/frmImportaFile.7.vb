@@ -125,16 +125,21 @@ gestioneerrori:
     End Function
 
     ''' <summary>
-    ''' True when the file can be read and each non-blank line starts with a record type Importa
-    ''' reads (A, B, C, D, G, H, Z); otherwise it says why and returns False.
+    ''' True when the file can be read, each non-blank line is a record of 1898 characters that
+    ''' starts with a record type Importa reads (A, B, C, D, G, H, Z), and the first is the A record
+    ''' of a CU supply (CUR16, as RecordAdiTesta writes it); otherwise it says why and returns False.
     ''' </summary>
     Private Function ProvaLetturaFileTelematico(ByVal Percorso As String) As Boolean
+        Dim Primo As Boolean = True
         Try
             For Each Riga As String In IO.File.ReadLines(Percorso)
-                If Trim(Riga) <> "" AndAlso InStr("ABCDGHZ", Mid(Riga, 1, 1)) = 0 Then
+                If Trim(Riga) = "" Then Continue For
+                If Len(Riga) <> 1898 OrElse InStr("ABCDGHZ", Mid(Riga, 1, 1)) = 0 OrElse _
+                   (Primo AndAlso Mid(Riga, 1, 20) <> "A" & Space(14) & "CUR16") Then
                     MsgBox("Il file selezionato non è un file telematico della Certificazione Unica.", MsgBoxStyle.Exclamation, "Controllo file")
                     Return False
                 End If
+                Primo = False
             Next
             Return True
         Catch ex As Exception

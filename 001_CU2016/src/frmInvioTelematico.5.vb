@@ -252,13 +252,14 @@ errCreaFileTelematico:
 
     ''' <summary>
     ''' The code/value pairs (8 + 16 characters) of one field; none when it is empty, zero or
-    ''' False. A flag is "1", an amount has two decimals, a dd/mm/yyyy or mm/yy date loses its
-    ''' "/", and a text past 16 characters goes on in pairs that begin with "+".
+    ''' False. A flag is "1", a whole number is plain, an amount has two decimals, a dd/mm/yyyy or
+    ''' mm/yy date loses its "/", and a text past 16 characters goes on in pairs that begin with "+".
     ''' </summary>
     Private Function CampoTelematico(ByVal Codice As String, ByVal Valore As Object) As List(Of String)
         Dim Coppie As New List(Of String)
         Dim Testo As String
         Dim I As Integer
+        Dim Intero As Reflection.FieldInfo
 
         Codice = FormattaStringaCPosizionali(Codice, 8, "AN")
         If IsDBNull(Valore) OrElse Valore Is Nothing Then Return Coppie
@@ -275,7 +276,10 @@ errCreaFileTelematico:
                 Next
             End If
         ElseIf IsNumeric(Valore) Then
-            If Valore <> 0 Then Coppie.Add(Codice & FormattaStringaCNonPosizionali(Valore, "VP"))
+            ' A field basModulo keeps as a whole number (Integer or Short) is a plain number.
+            Intero = GetType(basModulo).GetField(Trim(Codice))
+            Testo = If(Intero IsNot Nothing AndAlso (Intero.FieldType Is GetType(Integer) OrElse Intero.FieldType Is GetType(Short)), "NP", "VP")
+            If Valore <> 0 Then Coppie.Add(Codice & FormattaStringaCNonPosizionali(Valore, Testo))
         End If
         Return Coppie
     End Function

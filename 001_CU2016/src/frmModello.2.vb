@@ -32,6 +32,7 @@ Partial Public Class frmModello
                 Case vbCancel
                     ' Cancel keeps the form open with its edits in place.
                     e.Cancel = True
+                    InviaFile = False
                 Case vbYes
                     ' Save only after the data checks pass. If they fail, closing is cancelled so
                     ' the user can correct the data.
@@ -53,6 +54,7 @@ Partial Public Class frmModello
 
                     Else
                         e.Cancel = True
+                        InviaFile = False
                     End If
 
                 ' No, or any other answer, leaves without saving and follows the same return path

@@ -39,7 +39,7 @@ Partial Public Class frmModello
         drG3("DF001B57") = DF001B57
         drG3("DF001A58") = DF001A58
         drG3("DF001B58") = DF001B58
-        drG3("DF001A59") = DF001B58
+        drG3("DF001A59") = DF001A59
         drG3("DF001B59") = DF001B59
 
         'DATI FISCALI QUADRO B

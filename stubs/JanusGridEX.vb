@@ -13,6 +13,8 @@ Namespace Janus.Windows.GridEX
         Private _row As Integer = -1
         Private _sync, _pending, _stale As Boolean
         Private _layout As GridEXLayout
+        Private _filterMode As FilterMode
+        Private ReadOnly _filterRow As New List(Of TextBox)   ' the filter row's entries, one a visible column
 
         Public ReadOnly Property RootTable As Table
         Public ReadOnly Property SelectedItems As SelectedItemCollection
@@ -32,7 +34,6 @@ Namespace Janus.Windows.GridEX
         Public Property ColumnSetHeaders As InheritableBoolean
         Public Property DynamicFiltering As Boolean
         Public Property EnterKeyBehavior As EnterKeyBehavior
-        Public Property FilterMode As FilterMode
         Public Property FilterRowButtonStyle As FilterRowButtonStyle
         Public Property FilterRowUpdateMode As FilterRowUpdateMode
         Public Property GroupByBoxVisible As Boolean
@@ -72,6 +73,63 @@ Namespace Janus.Windows.GridEX
             End Set
         End Property
 
+        ' Automatic shows a filter row under the column headers: an entry per visible column, keeping
+        ' the rows whose cell contains its text (as a Contains FilterCondition does); None removes it.
+        Public Property FilterMode As FilterMode
+            Get
+                Return _filterMode
+            End Get
+            Set(value As FilterMode)
+                _filterMode = value
+                If _filterRow.Count > 0 Then ColumnHeadersHeight -= _filterRow(0).Height
+                For Each b In _filterRow
+                    b.Dispose()
+                Next
+                _filterRow.Clear()
+                If value = FilterMode.Automatic Then
+                    For Each c In RootTable.Columns.List.FindAll(Function(x) x.Visible)
+                        Dim b As New TextBox With {.Tag = c}
+                        AddHandler b.TextChanged, Sub() Refetch()
+                        _filterRow.Add(b)
+                    Next
+                    Controls.AddRange(_filterRow.ToArray())
+                End If
+                If _filterRow.Count > 0 Then ColumnHeadersHeight += _filterRow(0).Height   ' the headers grow by the entries
+                PlaceFilterRow()
+                Refetch()
+            End Set
+        End Property
+
+        ' Each entry sits in the bottom of its column's header.
+        Private Sub PlaceFilterRow()
+            For Each b In _filterRow
+                Dim r = GetColumnDisplayRectangle(RootTable.Columns.List.IndexOf(CType(b.Tag, Column)), False)
+                b.Visible = r.Width > 0
+                b.SetBounds(r.X, ColumnHeadersHeight - b.Height, r.Width, b.Height)
+            Next
+        End Sub
+
+        ' With the filter row a header's caption goes above its entry (Mono centres it in the whole header).
+        Protected Overrides Sub OnCellPainting(e As DataGridViewCellPaintingEventArgs)
+            MyBase.OnCellPainting(e)
+            If e.RowIndex <> -1 OrElse e.ColumnIndex < 0 OrElse _filterRow.Count = 0 Then Return
+            e.Paint(e.ClipBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
+            Dim r = e.CellBounds
+            r.Height -= _filterRow(0).Height
+            TextRenderer.DrawText(e.Graphics, CStr(e.FormattedValue), e.CellStyle.Font, r, e.CellStyle.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+            e.Handled = True
+        End Sub
+
+        Protected Overrides Sub OnColumnWidthChanged(e As DataGridViewColumnEventArgs)
+            MyBase.OnColumnWidthChanged(e)
+            PlaceFilterRow()
+        End Sub
+
+        Protected Overrides Sub OnScroll(e As ScrollEventArgs)
+            MyBase.OnScroll(e)
+            PlaceFilterRow()
+        End Sub
+
         Public Sub SetDataBinding(dataSource As Object, dataMember As String)
             Dim t = TryCast(dataSource, DataTable)
             If TypeOf dataSource Is DataSet Then t = CType(dataSource, DataSet).Tables(dataMember)
@@ -110,8 +168,12 @@ Namespace Janus.Windows.GridEX
                     _items.Add(r)
                 Next
             End If
-            Dim f = RootTable.FilterCondition
-            _shown = If(f Is Nothing, New List(Of GridEXRow)(_items), _items.FindAll(AddressOf f.Matches))
+            Dim f As New GridEXFilterCondition()   ' the FilterCondition and the filter row's entries, all to match
+            If RootTable.FilterCondition IsNot Nothing Then f.AddCondition(RootTable.FilterCondition)
+            For Each b In _filterRow
+                f.AddCondition(New GridEXFilterCondition(CType(b.Tag, Column), ConditionOperator.Contains, b.Text))
+            Next
+            _shown = _items.FindAll(AddressOf f.Matches)
             ShowRows()
         End Sub
 
@@ -273,7 +335,15 @@ Namespace Janus.Windows.GridEX
 
         Protected Overrides Sub OnRowPrePaint(e As DataGridViewRowPrePaintEventArgs)
             MyBase.OnRowPrePaint(e)
-            If e.RowIndex >= 0 AndAlso e.RowIndex < _shown.Count Then RaiseEvent FormattingRow(Me, New RowLoadEventArgs(_shown(e.RowIndex)))
+            If e.RowIndex < 0 OrElse e.RowIndex >= _shown.Count Then Return
+            _shown(e.RowIndex).RowStyle = Nothing   ' the handler sets it anew for each painting
+            RaiseEvent FormattingRow(Me, New RowLoadEventArgs(_shown(e.RowIndex)))
+        End Sub
+
+        ' The row's RowStyle colours its cells' text.
+        Protected Overrides Sub OnCellFormatting(e As DataGridViewCellFormattingEventArgs)
+            MyBase.OnCellFormatting(e)
+            If e.RowIndex >= 0 AndAlso e.RowIndex < _shown.Count AndAlso _shown(e.RowIndex).RowStyle IsNot Nothing Then e.CellStyle.ForeColor = _shown(e.RowIndex).RowStyle.ForeColor
         End Sub
 
         Public Class Table
@@ -409,6 +479,7 @@ Namespace Janus.Windows.GridEX
         Friend View As DataRowView                                           ' Nothing in unbound grids
         Friend ReadOnly Extra As New Dictionary(Of GridEX.Column, Object)   ' cells of unbound columns
         Public ReadOnly Property Cells As CellCollection
+        Public Property RowStyle As GridEXFormatStyle   ' set by the FormattingRow handler
 
         Friend Sub New(grid As GridEX)
             Me.Grid = grid
@@ -538,6 +609,10 @@ Namespace Janus.Windows.GridEX
             Next
             Return If(m, True)
         End Function
+    End Class
+
+    Public Class GridEXFormatStyle
+        Public Property ForeColor As Color
     End Class
 
     Public Class GridEXLayout

@@ -196,6 +196,36 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
+    Public Sub J19_IlPercipienteAnomaloERosso()
+        Dim f = ApriModello()
+        PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")
+        PercipienteCompleto(f, "BNCLRA85C45H501Z", "BIANCHI", g:=True)
+        Application.DoEvents()
+        f.rptcD.Refresh()
+        Dim colori = Enumerable.Range(0, f.rptcD.RowCount).Select(
+            Function(i)
+                f.rptcD.Row = i
+                Dim stile = f.rptcD.SelectedItems(0).GetRow().RowStyle
+                Return If(stile Is Nothing, "", stile.ForeColor.Name)
+            End Function)
+        Assert.Equal({"", "Red"}, colori)
+    End Sub
+
+    <Fact>
+    Public Sub J19_LaRigaDeiFiltriFiltraPerColonna()
+        Dim f = ApriModello()
+        PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")
+        PercipienteCompleto(f, "BNCLRA85C45H501Z", "BIANCHI")
+        f.chkAttivaFiltro.Checked = True
+        ' The entry under the Cognome header.
+        Dim cognome = f.rptcD.GetColumnDisplayRectangle(2, False)
+        f.rptcD.GetChildAtPoint(New Point(cognome.X + 5, f.rptcD.ColumnHeadersHeight - 5)).Text = "bianc"
+        Assert.Equal({"BIANCHI"}, Griglia(f, "COGNOME"))
+        f.chkAttivaFiltro.Checked = False
+        Assert.Equal({"VERDI", "BIANCHI"}, Griglia(f, "COGNOME"))
+    End Sub
+
+    <Fact>
     Public Sub J20_StampaElencoApreLAnteprimaDeiPercipienti()
         Dim f = ApriModello()
         PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")

@@ -124,7 +124,12 @@ errDarkModello:
     End Sub
 
     Private Sub rptcD_FormattingRow(ByVal sender As System.Object, ByVal e As Janus.Windows.GridEX.RowLoadEventArgs) Handles rptcD.FormattingRow
-
+        ' A payee saved with an accepted anomaly is drawn in red.
+        If e.Row.Cells("DatoAnomalo").Value = True Then
+            Dim fs As New Janus.Windows.GridEX.GridEXFormatStyle
+            fs.ForeColor = Color.Red
+            e.Row.RowStyle = fs
+        End If
     End Sub
 
 

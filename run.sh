@@ -3,10 +3,11 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 ROOT=$(pwd)
+export FONTCONFIG_FILE="$ROOT/fonts.conf"  # mono draws the forms' fonts with Liberation Sans (fonts.conf)
 
 install() {
   local need=()
-  for p in mono-complete xvfb xauth xdg-utils fonts-dejavu-core libsqlite3-0 sqlite3; do
+  for p in mono-complete xvfb xauth xdg-utils fonts-dejavu-core fonts-liberation libsqlite3-0 sqlite3; do
     dpkg -s "$p" >/dev/null 2>&1 || need+=("$p")
   done
   if [ ${#need[@]} -gt 0 ]; then

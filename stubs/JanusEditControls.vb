@@ -186,6 +186,12 @@ Namespace Janus.Windows.GridEX.EditControls
 
         Public Property VisualStyle As Janus.Windows.GridEX.VisualStyle
 
+        ' Mono docks the edit box (Fill) before the spin buttons (Right), so it runs on under them and
+        ' a number aligned Far is hidden there; docked after them, it ends where they begin.
+        Public Sub New()
+            Controls.OfType(Of TextBox)().First().BringToFront()
+        End Sub
+
         Public Property TextAlignment As Janus.Windows.GridEX.TextAlignment
             Get
                 Return CType(Array.IndexOf(EditBox.Aligns, TextAlign), Janus.Windows.GridEX.TextAlignment)
@@ -242,12 +248,23 @@ Namespace Janus.Windows.EditControls
         Inherits CheckBox
 
         Public Property VisualStyle As Janus.Windows.UI.VisualStyle
+
+        ' Mono's standard style wraps the caption some pixels short of the control's width and shows
+        ' only its first line; its System style lays the caption on the whole width beside the box.
+        Public Sub New()
+            FlatStyle = FlatStyle.System
+        End Sub
     End Class
 
     Public Class UIRadioButton
         Inherits RadioButton
 
         Public Property VisualStyle As Janus.Windows.UI.VisualStyle
+
+        ' As UICheckBox: the caption on the whole width.
+        Public Sub New()
+            FlatStyle = FlatStyle.System
+        End Sub
     End Class
 
     Public Class UIGroupBox

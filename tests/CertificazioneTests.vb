@@ -132,6 +132,14 @@ Public Class CertificazioneTests
         Assert.Equal({"Controllo|Codice assente in Tabella C annotazioni"}, visti)
     End Sub
 
+    ' frmCU shows its designed client area, Ok and Annulla whole at its foot.
+    <Fact>
+    Public Sub SiApreNellaDimensioneDisegnata()
+        Dim dimensione As Size
+        SuNuovoRigo(Sub(cu) dimensione = cu.ClientSize)
+        Assert.Equal(New Size(868, 645), dimensione)
+    End Sub
+
     ' A new payee whose module is added before Ok, in a list where a payee was deleted: it gets a
     ' progressive of its own and Ok leaves the other payees as they were.
     <Fact>

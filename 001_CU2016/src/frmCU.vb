@@ -4,6 +4,14 @@
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    Public Sub New()
+        InitializeComponent()
+        ' Mono fits the frame to ClientSize when FormBorderStyle is set, here while ControlBox is off
+        ' and Text still empty, so without a caption; the caption Text brings then takes 19 px of the
+        ' client area. Set again, ClientSize gets the frame with its caption.
+        ClientSize = ClientSize
+    End Sub
+
     Friend WithEvents txtDF001874 As Janus.Windows.GridEX.EditControls.NumericEditBox
     Friend WithEvents txtDF001881 As Janus.Windows.GridEX.EditControls.NumericEditBox
     Friend WithEvents chkENORESSHUMAKER As Janus.Windows.EditControls.UICheckBox

@@ -260,6 +260,7 @@ errCreaFileTelematico:
         Dim Testo As String
         Dim I As Integer
         Dim Intero As Reflection.FieldInfo
+        Dim Tipo As String
 
         Codice = FormattaStringaCPosizionali(Codice, 8, "AN")
         If IsDBNull(Valore) OrElse Valore Is Nothing Then Return Coppie
@@ -278,8 +279,8 @@ errCreaFileTelematico:
         ElseIf IsNumeric(Valore) Then
             ' A field basModulo keeps as a whole number (Integer or Short) is a plain number.
             Intero = GetType(basModulo).GetField(Trim(Codice))
-            Testo = If(Intero IsNot Nothing AndAlso (Intero.FieldType Is GetType(Integer) OrElse Intero.FieldType Is GetType(Short)), "NP", "VP")
-            If Valore <> 0 Then Coppie.Add(Codice & FormattaStringaCNonPosizionali(Valore, Testo))
+            Tipo = If(Intero IsNot Nothing AndAlso (Intero.FieldType Is GetType(Integer) OrElse Intero.FieldType Is GetType(Short)), "NP", "VP")
+            If Valore <> 0 Then Coppie.Add(Codice & FormattaStringaCNonPosizionali(Valore, Tipo))
         End If
         Return Coppie
     End Function

@@ -245,9 +245,9 @@ Module basCheckCFPIVA
             ControlloTotale = False
         End If
 
-        ' Only the first 11 characters are examined, and only the odd positions 1, 3, 5, 7 and 9
+        ' Exactly 11 characters are required, and only the odd positions 1, 3, 5, 7 and 9
         ' are tested for digits here.
-        If Len(PIVA) < 11 Then ControlloTotale = False
+        If Len(PIVA) <> 11 Then ControlloTotale = False
         Esamina = 1
         For S1 = 1 To 5
             If Not IsNumeric(Mid(PIVA, Esamina, 1)) Then
@@ -322,7 +322,7 @@ Module basCheckCFPIVA
         If Len(Trim(CF)) = 16 Then
             ' Characters 12 to 15 hold the municipality code, which is matched against
             ' _Comuni.CodiceFiscale.
-            CCF = Mid(CF, 12, 4)
+            CCF = Mid(Trim(CF), 12, 4)
             rs.Open("SELECT Comune FROM _Comuni WHERE CodiceFiscale='" & Replace(CCF, "'", "''") & "'", Base, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
             If Not rs.EOF Then
                 ComuneNascitaDaCodiceFiscale = rs.Fields("Comune").Value

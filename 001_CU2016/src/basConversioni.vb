@@ -71,6 +71,7 @@ Errore_Conversioni:
     End Function
 
     Private Sub Conversione()
+        On Error GoTo Errore_Conversione
         Dim AppoggioRS As ADODB.Recordset
 
         Dim Conta As Integer
@@ -107,6 +108,13 @@ Errore_Conversioni:
         Base.Execute("UPDATE D SET PROTOCOLLO_SOST_ANN='' WHERE PROTOCOLLO_SOST_ANN IS NULL")
         Base.Execute("UPDATE D SET PROTOCOLLO='' WHERE PROTOCOLLO IS NULL")
 
+        Exit Sub
+Errore_Conversione:
+        If GestioneERRORE(Err().Number, Err.Description, "Conversione", False) <> "N" Then
+            Resume Next
+        End If
+
+        End
 
     End Sub
 
@@ -147,6 +155,7 @@ Errore_Conversioni:
             ' Any failure to open, not only a missing table, gives False; the name is used without
             ' brackets.
             AppoggioRS.Open("SELECT TOP 1 * FROM " & NOME & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
+            AppoggioRS.Close()
         Catch ex As Exception
             T = False
         End Try

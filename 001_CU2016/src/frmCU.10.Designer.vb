@@ -52,7 +52,7 @@ Partial Class frmCU
         UiComboBoxItem40.FormatStyle.Alpha = 0
         UiComboBoxItem40.IsSeparator = False
         UiComboBoxItem40.Text = "6"
-        UiComboBoxItem40.Value = 6UI
+        UiComboBoxItem40.Value = 6
         '
         'UiComboBoxItem41
         '

@@ -68,7 +68,7 @@ Partial Class frmCU
         UIComboBoxItem87.FormatStyle.Alpha = 0
         UIComboBoxItem87.IsSeparator = False
         UIComboBoxItem87.Text = "6"
-        UIComboBoxItem87.Value = 6UI
+        UIComboBoxItem87.Value = 6
         UIComboBoxItem88.FormatStyle.Alpha = 0
         UIComboBoxItem88.IsSeparator = False
         UIComboBoxItem88.Text = "7"

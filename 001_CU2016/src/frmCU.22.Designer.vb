@@ -457,7 +457,7 @@ Partial Class frmCU
         Me.txtAU001138.Location = New System.Drawing.Point(601, 167)
         Me.txtAU001138.Name = "txtAU001138"
         Me.txtAU001138.Size = New System.Drawing.Size(171, 20)
-        Me.txtAU001138.TabIndex = 0
+        Me.txtAU001138.TabIndex = 25
         Me.txtAU001138.Text = "0,00"
         Me.txtAU001138.Value = 0.0R
         Me.txtAU001138.ValueType = Janus.Windows.GridEX.NumericEditValueType.Double

@@ -84,15 +84,6 @@ Partial Public Class frmCU
                 End If
                 DatoAnomaloDettagli = True
             End If
-            If Trim(Me.txtNOME.Text) = "" Then
-                If (MsgBox("Campo 3 - Nome obbligatorio. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
-                    tabCertificazione.TabPages.Item("tabPercipiente").Selected = True
-                    txtNOME.Focus()
-                    ControllaDati = False
-                    Exit Function
-                End If
-                DatoAnomaloDettagli = True
-            End If
             ' SelectedValue is compared to Nothing with =, a late-bound comparison. It is also
             ' true when the value is an empty string or zero, so those entries count as no
             ' selection as well.
@@ -126,7 +117,7 @@ Partial Public Class frmCU
             If Trim(Me.txtPRNASCITA.Text) = "" Then
                 If (MsgBox("Campo 7 - Provincia di nascita obbligatorio. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
                     tabCertificazione.TabPages.Item("tabPercipiente").Selected = True
-                    txtCOMUNENASCITA.Focus()
+                    txtPRNASCITA.Focus()
                     ControllaDati = False
                     Exit Function
                 End If
@@ -739,7 +730,7 @@ Partial Public Class frmCU
                 If (MsgBox("Il campo 333 non può essere superiore al campo 326 + 327. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
                     tabCertificazione.TabPages.Item("tabG").Selected = True
                     UiTabPageG.TabPages("UiTabPageG3").Selected = True
-                    txtDB001331.Focus()
+                    txtDB001333.Focus()
                     ControllaDati = False
                     Exit Function
                 End If
@@ -952,7 +943,7 @@ Partial Public Class frmCU
                     If (MsgBox("Il campo 399 è obbligatorio se valorizzato il compo 396. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
                         tabCertificazione.TabPages.Item("tabG").Selected = True
                         UiTabPageG.TabPages("UiTabPageG4").Selected = True
-                        txtDB001325.Focus()
+                        txtDB001399.Focus()
                         ControllaDati = False
                         Exit Function
                     End If
@@ -1142,7 +1133,7 @@ Partial Public Class frmCU
                 If (MsgBox("Il campo 488 non può essere maggiore del campo 487. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
                     tabCertificazione.TabPages.Item("tabG").Selected = True
                     UiTabPageG.TabPages("UiTabPageG6").Selected = True
-                    txtDB001483.Focus()
+                    txtDB001488.Focus()
                     ControllaDati = False
                     Exit Function
                 End If
@@ -1203,7 +1194,7 @@ Partial Public Class frmCU
                     If (MsgBox("Il campo 515 deve essere minore del 2016. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
                         tabCertificazione.TabPages.Item("tabG").Selected = True
                         UiTabPageG.TabPages("UiTabPageG7").Selected = True
-                        txtDB001501.Focus()
+                        txtDB001515.Focus()
                         ControllaDati = False
                         Exit Function
                     End If
@@ -1339,19 +1330,18 @@ Partial Public Class frmCU
                         Exit Function
                     End If
                     DatoAnomaloDettagli = True
-                Else
-                    If Trim(Me.txtDB601004.Text) <> "" Then
-                        If Me.chkDB601001.Checked = False Then
-                            If (MsgBox("In presenza del Codice fiscale del coniuge è obbligatorio spuntare il campo coniuge. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
-                                tabCertificazione.TabPages.Item("tabG").Selected = True
-                                UiTabPageG.TabPages("UiTabPageG9").Selected = True
-                                chkDB601001.Focus()
-                                ControllaDati = False
-                                Exit Function
-                            End If
-                            DatoAnomaloDettagli = True
-                        End If
+                End If
+            End If
+            If Trim(Me.txtDB601004.Text) <> "" Then
+                If Me.chkDB601001.Checked = False Then
+                    If (MsgBox("In presenza del Codice fiscale del coniuge è obbligatorio spuntare il campo coniuge. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
+                        tabCertificazione.TabPages.Item("tabG").Selected = True
+                        UiTabPageG.TabPages("UiTabPageG9").Selected = True
+                        chkDB601001.Focus()
+                        ControllaDati = False
+                        Exit Function
                     End If
+                    DatoAnomaloDettagli = True
                 End If
             End If
 
@@ -1589,7 +1579,7 @@ Partial Public Class frmCU
                     If (MsgBox("Campo 6 obbligatorio nel quadro lavoratore autonomo. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
                         tabCertificazione.TabPages.Item("tabH").Selected = True
                         UiTabPageH.TabPages.Item("UiTabPageH1").Selected = True
-                        txtAU001004.Focus()
+                        cmbAU001006.Focus()
                         ControllaDati = False
                         Exit Function
                     End If
@@ -1624,7 +1614,7 @@ Partial Public Class frmCU
                 DatoAnomaloDettagli = True
             End If
 
-            ' Field 12 must be zero unless field 1 is N.
+            ' Fields 12, 13, 15 and 16 must be zero unless field 1 is N.
             If cmbAU001001.SelectedValue <> "N" Then
                 If txtAU001012.Value <> 0 Then
                     If (MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 12 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
@@ -1636,37 +1626,37 @@ Partial Public Class frmCU
                     End If
                     DatoAnomaloDettagli = True
                 End If
-            End If
-            If txtAU001013.Value <> 0 Then
-                If (MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 13 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
-                    tabCertificazione.TabPages.Item("tabH").Selected = True
-                    UiTabPageH.TabPages.Item("UiTabPageH1").Selected = True
-                    txtAU001013.Focus()
-                    ControllaDati = False
-                    Exit Function
+                If txtAU001013.Value <> 0 Then
+                    If (MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 13 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
+                        tabCertificazione.TabPages.Item("tabH").Selected = True
+                        UiTabPageH.TabPages.Item("UiTabPageH1").Selected = True
+                        txtAU001013.Focus()
+                        ControllaDati = False
+                        Exit Function
+                    End If
+                    DatoAnomaloDettagli = True
                 End If
-                DatoAnomaloDettagli = True
-            End If
 
-            If txtAU001015.Value <> 0 Then
-                If (MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 15 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
-                    tabCertificazione.TabPages.Item("tabH").Selected = True
-                    UiTabPageH.TabPages.Item("UiTabPageH1").Selected = True
-                    txtAU001015.Focus()
-                    ControllaDati = False
-                    Exit Function
+                If txtAU001015.Value <> 0 Then
+                    If (MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 15 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
+                        tabCertificazione.TabPages.Item("tabH").Selected = True
+                        UiTabPageH.TabPages.Item("UiTabPageH1").Selected = True
+                        txtAU001015.Focus()
+                        ControllaDati = False
+                        Exit Function
+                    End If
+                    DatoAnomaloDettagli = True
                 End If
-                DatoAnomaloDettagli = True
-            End If
-            If txtAU001016.Value <> 0 Then
-                If (MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 16 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
-                    tabCertificazione.TabPages.Item("tabH").Selected = True
-                    UiTabPageH.TabPages.Item("UiTabPageH1").Selected = True
-                    txtAU001016.Focus()
-                    ControllaDati = False
-                    Exit Function
+                If txtAU001016.Value <> 0 Then
+                    If (MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 16 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
+                        tabCertificazione.TabPages.Item("tabH").Selected = True
+                        UiTabPageH.TabPages.Item("UiTabPageH1").Selected = True
+                        txtAU001016.Focus()
+                        ControllaDati = False
+                        Exit Function
+                    End If
+                    DatoAnomaloDettagli = True
                 End If
-                DatoAnomaloDettagli = True
             End If
 
             ' Field 14 is capped by 12 plus 13, field 17 by 15 plus 16, and field 19 by 18.
@@ -1684,7 +1674,7 @@ Partial Public Class frmCU
                 If (MsgBox("Il campo 17 non puù essere superiore alla somma del campo 15 più il campo 16 del quadro lavoratore autonomo. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
                     tabCertificazione.TabPages.Item("tabH").Selected = True
                     UiTabPageH.TabPages.Item("UiTabPageH1").Selected = True
-                    txtAU001014.Focus()
+                    txtAU001017.Focus()
                     ControllaDati = False
                     Exit Function
                 End If
@@ -1695,7 +1685,7 @@ Partial Public Class frmCU
                 If (MsgBox("Campo 19 non può essere superiore al campo 18 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No) Then
                     tabCertificazione.TabPages.Item("tabH").Selected = True
                     UiTabPageH.TabPages.Item("UiTabPageH1").Selected = True
-                    txtAU001008.Focus()
+                    txtAU001019.Focus()
                     ControllaDati = False
                     Exit Function
                 End If

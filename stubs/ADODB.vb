@@ -43,6 +43,11 @@ Namespace ADODB
         adParamInput = 1
     End Enum
 
+    Public Enum ObjectStateEnum
+        adStateClosed = 0
+        adStateOpen = 1
+    End Enum
+
     ' ADO's enum members, bare as VB6 saw them (frmSceltaModello names them so). A project import
     ' of this module gives them without the shared members of System.Enum (Format, Parse, ...)
     ' that an import of the enum types would bring in.
@@ -80,6 +85,12 @@ Namespace ADODB
             Db.Close()
             Db = Nothing
         End Sub
+
+        Public ReadOnly Property State As ObjectStateEnum
+            Get
+                Return If(Db Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+            End Get
+        End Property
 
         ' Only statements without results go through Execute in the code.
         Public Sub Execute(ByVal CommandText As String)
@@ -195,6 +206,12 @@ Namespace ADODB
             RowIds.Clear()
             Changed.Clear()
         End Sub
+
+        Public ReadOnly Property State As ObjectStateEnum
+            Get
+                Return If(Data Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+            End Get
+        End Property
 
         Public ReadOnly Property EOF As Boolean
             Get

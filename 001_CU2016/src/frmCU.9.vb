@@ -39,6 +39,8 @@ Partial Public Class frmCU
                 txtAPP.Focus()
             End If
 
+            RsApp.Close()
+
         End If
 
         Exit Sub
@@ -49,6 +51,10 @@ errentra:
         ' failed.
         If GestioneERRORE(Err.Number, Err.Description, "txtDN0010XX_DoubleClick", False) <> "N" Then
             Resume Next
+        End If
+
+        If RsApp IsNot Nothing AndAlso RsApp.State = ADODB.ObjectStateEnum.adStateOpen Then
+            RsApp.Close()
         End If
 
     End Sub

@@ -123,6 +123,7 @@ errGestione:
                 If Not IsDBNull(RsElenco.Fields("RCFRS").Value) Then txtRCFRS.Text = RsElenco.Fields("RCFRS").Value
                 If Not IsDBNull(RsElenco.Fields("INTCF").Value) Then txtINTCF.Text = RsElenco.Fields("INTCF").Value
             End If
+            RsElenco.Close()
         End If
 
 
@@ -273,6 +274,7 @@ errGestione:
                     ' ModelloNuovo is tested again only after the dialog closes.
                     frmSceltaModello.SceltaModello(TipoInvio)
                     If frmSceltaModello.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                        RsCertUniche.Close()
                         Exit Sub
                     End If
                     If ModelloNuovo = True Then
@@ -295,12 +297,15 @@ errGestione:
                             Me.Close()
                             Me.Dispose()
 
+                        Else
+                            RsCertUniche.Close()
                         End If
                     End If
                 End If
 
             Else
                 Dim RsMod1 As New ADODB.Recordset
+                RsCertUniche.Close()
 
 
                 ' Any filing that is not ordinary counts here, whatever its exact TIPOINVIO value.
@@ -310,6 +315,7 @@ errGestione:
                 If Not RsMod1.EOF Then
                     frmSceltaModello.SceltaModello(TipoInvio)
                     If frmSceltaModello.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                        RsMod1.Close()
                         Exit Sub
                     End If
                     If ModelloNuovo = True Then
@@ -330,6 +336,8 @@ errGestione:
                             Me.Close()
                             Me.Dispose()
 
+                        Else
+                            RsMod1.Close()
                         End If
                     End If
                 Else

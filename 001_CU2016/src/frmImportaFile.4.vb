@@ -224,7 +224,7 @@ Partial Public Class frmImportaFile
             End If
             sCampo = "AU001033"
             If Trim(Mid(Dato(k), 1, 8)) = sCampo Then
-                rec.Fields(sCampo).Value = csDbl(Trim(Mid(Dato(k), 9, 16)))
+                rec.Fields(sCampo).Value = Trim(Mid(Dato(k), 9, 16))
             End If
             sCampo = "AU001034"
             If Trim(Mid(Dato(k), 1, 8)) = sCampo Then

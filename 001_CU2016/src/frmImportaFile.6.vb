@@ -5,7 +5,7 @@ Partial Public Class frmImportaFile
     ''' Copies one imported batch, identified by IDcom, into the company identified by
     ''' IDcomAziendaPresente. Each D row of the batch becomes a new D row numbered from the next
     ''' free PROGRESSIVO of that company. Its H, G1, G2 and G3 rows are copied with the same new
-    ''' number. Once every D row has been handled, the imported batch is passed to
+    ''' number. Once every D row has been handled with no error skipped, the imported batch is passed to
     ''' EliminaModelloImportato. Errors are handed to GestioneERRORE, and the user either skips them
     ''' or ends the program.
     ''' </summary>
@@ -27,6 +27,8 @@ Partial Public Class frmImportaFile
         ' prog holds the PROGRESSIVO to give the next copied D row and its children in the target
         ' company. Long is 64-bit here.
         Dim prog As Long
+        ' erroreSaltato becomes True when the user chooses to go on after an error.
+        Dim erroreSaltato As Boolean = False
 
         ' 1 is the first number used when the target company has no D rows, or only rows whose
         ' PROGRESSIVO is null, zero or negative.
@@ -844,10 +846,12 @@ Partial Public Class frmImportaFile
         Dcom.Close()
         D.Close()
 
-        ' The imported batch is removed only after the copy loop has run to the end. It is removed
-        ' whether or not errors were skipped along the way by the user's choice in the handler.
+        ' The imported batch is removed only after the copy loop has run to the end. It is kept
+        ' when any error was skipped along the way by the user's choice in the handler.
         ' With an empty batch the loop never runs and the batch is removed straight away.
-        EliminaModelloImportato(IDcom)
+        If Not erroreSaltato Then
+            EliminaModelloImportato(IDcom)
+        End If
 
         ' Exit Sub keeps a normal completion from running on into the error handler below.
         Exit Sub
@@ -861,6 +865,7 @@ errorperdichiarazione:
         If GestioneERRORE(Err.Number, Err.Description, Me.Text & " FondiDichiarazione", False) <> "N" Then
             ' Resume Next continues with the statement after the one that failed. A failing field
             ' assignment is simply left out, and the rest of the row is still written.
+            erroreSaltato = True
             Resume Next
         Else
             End

@@ -343,7 +343,7 @@ Partial Public Class frmInvioTelematico
                 If Not IsNumeric(Stringa) Then
                     Stringa = "000000000000"
                 End If
-                If Len(Stringa) > Lung Then
+                If Len(Stringa) > 12 Then
                     Stringa = Microsoft.VisualBasic.Right(Stringa, 12)
                 End If
                 StrZeri = "000000000000"

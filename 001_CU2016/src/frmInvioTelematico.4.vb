@@ -57,12 +57,12 @@ Partial Public Class frmInvioTelematico
         End If
         If TotRecord > LimiteRecordXFile Then
             ' Assigning to a Long rounds to the nearest whole number, with ties going to even. Two
-            ' records per file are then added. The +0.5 pushes most fractions up. Example with a
-            ' limit of 1000 and 2500 records: 2.5 becomes 2, the total becomes 2504, and 2.504 +
-            ' 0.5 gives 3 files.
+            ' records per file are then added. The file count is rounded up. Example with a
+            ' limit of 1000 and 2500 records: 2.5 becomes 2, the total becomes 2504, and 2.504
+            ' rounded up gives 3 files.
             TotInvii = (TotRecord / LimiteRecordXFile)
             TotRecord = TotInvii * 2 + TotRecord
-            TotInvii = TotRecord / LimiteRecordXFile + 0.5
+            TotInvii = Math.Ceiling(TotRecord / LimiteRecordXFile)
             ProgrInvio = 1
         Else
             ' Everything fits in one file, so both counters stay 0.

@@ -283,17 +283,17 @@ Partial Public Class frmModello
                 End If
             End If
 
-            If Trim(Dato(11)) = "" Then
-                Dato(12) = ""
-                Dato(13) = ""
+            If Trim(EnteAzienda(11)) = "" Then
+                EnteAzienda(12) = ""
+                EnteAzienda(13) = ""
                 If Mid(Trim(TipoTributo), 1, 2) = "N" Then
                     Anomalia = True
                 End If
             End If
-            If Trim(Dato(14)) = "" Then
-                Dato(15) = ""
-                Dato(16) = ""
-                If AU001001 = "N" Then
+            If Trim(EnteAzienda(14)) = "" Then
+                EnteAzienda(15) = ""
+                EnteAzienda(16) = ""
+                If Mid(Trim(TipoTributo), 1, 2) = "N" Then
                     Anomalia = True
                 End If
             End If
@@ -307,9 +307,6 @@ Partial Public Class frmModello
                 Anomalia = True
             End If
 
-            EnteAzienda(11) = ""
-            EnteAzienda(12) = ""
-            EnteAzienda(13) = ""
 
             Dato(0) = "1"
             ' Each field is trimmed and cut to its fixed width; a 30-character surname keeps its
@@ -534,6 +531,11 @@ errori:
         If GestioneERRORE(Err.Number, Err.Description, Me.Text & " - ImportQuadroH_Da_Abaco", False) <> "N" Then
             Resume Next
         End If
+        If rsMov.State <> ObjectStateEnum.adStateClosed Then rsMov.Close()
+        If rsAnagrafica.State <> ObjectStateEnum.adStateClosed Then rsAnagrafica.Close()
+        If rsEnti.State <> ObjectStateEnum.adStateClosed Then rsEnti.Close()
+        If rsAziende.State <> ObjectStateEnum.adStateClosed Then rsAziende.Close()
+        If BaseAbaco.State <> ObjectStateEnum.adStateClosed Then BaseAbaco.Close()
     End Sub
 #End Region
 

@@ -92,8 +92,8 @@ errDarkModello:
         Dim PP As Long = 1
         Dim R As DataRow
         Dim r1 As Int32
-        ' With no rows in the grid the result stays 1.
-        If rptcD.RowCount > 0 Then
+        ' With no rows in the table the result stays 1.
+        If dsD.Tables("D").Rows.Count > 0 Then
             pgbTempo.Maximum = dsD.Tables("D").Rows.Count
             pgbTempo.Value = pgbTempo.Minimum
 

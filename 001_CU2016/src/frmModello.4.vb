@@ -43,10 +43,11 @@ Partial Public Class frmModello
       Rs.AddNew()
     Else
       Rs.Open("SELECT * FROM AB_FRONTESPIZIO WHERE ID=" & lblID.Text & "", Base, 1, 3)
-      ' If no header exists with the shown ID, a new record is added. lblID still keeps the shown
-      ' value, because the stored ID is read back only when lblID is "0".
+      ' If no header exists with the shown ID, a new record is added. lblID is set to "0" so the
+      ' new record's ID is read back below, as for any new header.
       If Rs.EOF = True Then
         Rs.AddNew()
+        lblID.Text = "0"
       End If
     End If
     ' Every row written by this method carries the company code CodAnaAzienda as well as the

@@ -199,6 +199,7 @@ Si_Errore:
         Select Case GestioneERRORE(Err.Number, Err.Description, Me.Text & " - CortruisciRicerca", False)
             Case "N" : Resume Next
         End Select
+        If adoRs.State = ADODB.ObjectStateEnum.adStateOpen Then adoRs.Close()
 
     End Sub
 

@@ -35,6 +35,7 @@ Public Class frmRicercaCU
             End If
             rsFrontespizio.MoveNext()
         End While
+        rsFrontespizio.Close()
 
         System.Windows.Forms.Cursor.Current = Cursors.Default
         Me.Enabled = True

@@ -13,6 +13,7 @@ Public Class frmSceltaModello
             optModello2.Checked = True
             optModello1.Checked = False
         End If
+        RCC.Close()
         Exit Sub
 err_:
         ' On any error the options keep their current state, which by default is "recall

@@ -539,6 +539,10 @@ Partial Public Class clsStampaModelloOrdinario
 
                     FoglioTre(12) = Rs2.Fields("CF").Value
 
+                    For B9% = 1 To 16
+                        CFSPEZZATO(B9%) = ""
+                    Next B9%
+
                     'SPEZZETTO CODICE FISCALE PER RIMPIAZZARE SUI MODELLI
                     If Len(Rs2.Fields("CF").Value) > 0 Then
                         For B9% = 1 To Len(Rs2.Fields("CF").Value)
@@ -1102,13 +1106,12 @@ Partial Public Class clsStampaModelloOrdinario
                             ' Each of the 12 characters of the trimmed code becomes a checkbox:
                             ' "0" gives blank and anything else gives "X". For example,
                             ' "100000000001" ticks boxes 1 and 12. Positions past the end of a
-                            ' shorter string also get "X", because Mid returns "" there and only
-                            ' "0" clears a box.
+                            ' shorter string stay blank, because Mid returns "" there.
                             FoglioOtto(8) = Trim(FoglioOtto(8))
                             For b13% = 1 To 12
 
                                 FoglioOttovalori1prima(b13%) = Mid(FoglioOtto(8), b13%, 1)
-                                If FoglioOttovalori1prima(b13%) = "0" Then
+                                If FoglioOttovalori1prima(b13%) = "0" OrElse FoglioOttovalori1prima(b13%) = "" Then
                                     FoglioOttovalori1prima(b13%) = ""
                                 Else
                                     FoglioOttovalori1prima(b13%) = "X"
@@ -1121,7 +1124,7 @@ Partial Public Class clsStampaModelloOrdinario
                             For b14% = 1 To 12
 
                                 FoglioOttovalori1seconda(b14%) = Mid(FoglioOtto(14), b14%, 1)
-                                If FoglioOttovalori1seconda(b14%) = "0" Then
+                                If FoglioOttovalori1seconda(b14%) = "0" OrElse FoglioOttovalori1seconda(b14%) = "" Then
                                     FoglioOttovalori1seconda(b14%) = ""
                                 Else
                                     FoglioOttovalori1seconda(b14%) = "X"
@@ -1134,7 +1137,7 @@ Partial Public Class clsStampaModelloOrdinario
                             For b15% = 1 To 12
 
                                 FoglioOttovalori2(b15%) = Mid(FoglioOtto(34), b15%, 1)
-                                If FoglioOttovalori2(b15%) = "0" Then
+                                If FoglioOttovalori2(b15%) = "0" OrElse FoglioOttovalori2(b15%) = "" Then
                                     FoglioOttovalori2(b15%) = ""
                                 Else
                                     FoglioOttovalori2(b15%) = "X"
@@ -1552,6 +1555,12 @@ GESTIONE_ERRORE:
         If GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - Compare", False) <> "N" Then
             Resume Next
         End If
+
+        If Not Rs3 Is Nothing AndAlso Rs3.State <> ObjectStateEnum.adStateClosed Then Rs3.Close()
+        If Not Rs1 Is Nothing AndAlso Rs1.State <> ObjectStateEnum.adStateClosed Then Rs1.Close()
+        If Not Rs2 Is Nothing AndAlso Rs2.State <> ObjectStateEnum.adStateClosed Then Rs2.Close()
+        If Not Base Is Nothing AndAlso Base.State <> ObjectStateEnum.adStateClosed Then Base.Close()
+        Base = Nothing
 
         ' Restores the cursor on the path where the handler stopped the run.
         System.Windows.Forms.Cursor.Current = Cursors.Default

@@ -144,9 +144,9 @@ errStampaDefinitivamente:
         FrmL.lstvLista.Items.Add(BItem)
 
         ' The page is counted only once its file is visible on disk.
-        While System.IO.File.Exists(TMP) = False
-            'continua 
-        End While
+        If System.IO.File.Exists(TMP) = False Then
+            Exit Sub
+        End If
 
         ' The temporary name is a timestamp to the second, so this pause makes the next page's Now
         ' differ and keeps it from reusing and deleting this page's file.

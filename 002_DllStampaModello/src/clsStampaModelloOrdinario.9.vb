@@ -208,9 +208,10 @@ Partial Public Class clsStampaModelloOrdinario
         Documento.ShowTextAt(131, Riga, Dato(1))
         Riga = 146
         Documento.ShowTextAt(168, Riga, Dato(2))
-        ' Unlike the flag on page 10, an empty flag here is not replaced with "0". CBool therefore
+        ' As with the flag on page 10, an empty flag here is replaced with "0". CBool otherwise
         ' needs "1", "0", a number, or "True"/"False" in Dato(3), 36, 104 and 108.
         If Prova Then Dato(3) = "1"
+        If Len(Dato(3)) = 0 Then Dato(3) = "0"
         Documento.ShowTextAt(225, Riga, DaBooleanAX(CBool(Dato(3))))
         Documento.ShowTextAt(312, Riga, FormattaADestra(Dato(4), 18, 2))
         Documento.ShowTextAt(466, Riga, FormattaADestra(Dato(5), 18, 2))
@@ -248,6 +249,7 @@ Partial Public Class clsStampaModelloOrdinario
         Documento.ShowTextAt(168, Riga, FormattaADestra(Dato(34), 18, 2))
         Documento.ShowTextAt(312, Riga, FormattaADestra(Dato(35), 18, 2))
         If Prova Then Dato(36) = "1"
+        If Len(Dato(36)) = 0 Then Dato(36) = "0"
         Documento.ShowTextAt(464, Riga, DaBooleanAX(CBool(Dato(36))))
         Riga = 471
         Documento.ShowTextAt(168, Riga, FormattaADestra(Dato(37), 18, 2))
@@ -280,12 +282,14 @@ Partial Public Class clsStampaModelloOrdinario
         Documento.ShowTextAt(291, Riga, FormattaADestra(Dato(102), 13, 2))
         Documento.ShowTextAt(444, Riga, FormattaADestra(Dato(103), 13, 2))
         If Prova Then Dato(104) = "1"
+        If Len(Dato(104)) = 0 Then Dato(104) = "0"
         Documento.ShowTextAt(550, Riga, DaBooleanAX(CBool(Dato(104))))
         Riga = 709
         Documento.ShowTextAt(140, Riga, Dato(105))
         Documento.ShowTextAt(291, Riga, FormattaADestra(Dato(106), 13, 2))
         Documento.ShowTextAt(444, Riga, FormattaADestra(Dato(107), 13, 2))
         If Prova Then Dato(108) = "1"
+        If Len(Dato(108)) = 0 Then Dato(108) = "0"
         Documento.ShowTextAt(550, Riga, DaBooleanAX(CBool(Dato(108))))
         ' The last two rows use a narrower format width of 11, which matches the column spacing of
         ' about 100 points.

@@ -80,8 +80,8 @@ Public Class clsStampaModelloSintetico
                                  ByVal CampoDOrdinamento As String, _
                                  ByVal CampoOrdinamentoDaStampare As String) As Boolean
 
-        ' Stays True unless the template check sets it False; an error handled at L1 leaves the
-        ' value it had.
+        ' Stays True unless the template check sets it False, or an error answered "N" at L1
+        ' sets it False.
         IniziaStampa = True
 
         On Error GoTo L1
@@ -190,6 +190,8 @@ Public Class clsStampaModelloSintetico
             If Progressivo <> 0 Then
                 ' Progressivo 0 adds no filter. The text is appended to the employee query below.
                 FiltroSingoloprogessivo = " AND PROGRESSIVO=" & Progressivo & " "
+            Else
+                FiltroSingoloprogessivo = ""
             End If
 
             Cursor.Current = Cursors.WaitCursor
@@ -321,6 +323,9 @@ Public Class clsStampaModelloSintetico
 
                 ' One character per slot, for sheet 8, which is printed only when the employee has
                 ' no H rows.
+                For ID = 1 To 16
+                    CFSPEZZATO(ID) = ""
+                Next ID
                 If Len(Records_Aziende.Fields("CF").Value) > 0 Then
                     For ID = 1 To Len(Records_Aziende.Fields("CF").Value)
                         CFSPEZZATO(ID) = Mid(Records_Aziende.Fields("CF").Value, ID, 1)
@@ -1051,8 +1056,16 @@ L0:
         Exit Function
 L1:
         ' Any answer other than "N" from GestioneERRORE resumes at the statement after the failing
-        ' one. "N" resets the cursor and leaves with the current return value.
+        ' one. "N" closes the recordsets and the database, resets the cursor and returns False.
         If GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - InizioStampa", False) <> "N" Then Resume Next
+        On Error GoTo -1
+        On Error Resume Next
+        IniziaStampa = False
+        Records_Giri2.Close()
+        Records_Giri.Close()
+        Records_Aziende.Close()
+        Base.Close()
+        Base = Nothing
         Cursor.Current = Cursors.Default
         Exit Function
     End Function
@@ -1104,12 +1117,16 @@ L1:
             I = I + 1
         Loop
 
-        ' Sorting happens before the empty check. With no pages the method returns without closing
-        ' the forms.
+        ' Sorting happens before the empty check. With no pages the method closes the forms and
+        ' returns.
         FrmL.OrdinaLista()
 
 
         If FrmL.lstvLista.Items.Count = 0 Then
+            FrmL.Close()
+            FrmL.Dispose()
+            frmProg.Close()
+            frmProg.Dispose()
             MsgBox("Nessuna stampa creata", vbInformation, "Controllo:")
             Exit Sub
         End If
@@ -1162,6 +1179,7 @@ L0:
     Private Sub SalvaFile(ByVal FileP As PDFDocument4)
 
         Dim AppoNome As String = ""
+        Dim Errore As Boolean = False
         Dim LsI As ListViewItem = New ListViewItem
         Dim LsS As ListViewItem.ListViewSubItem = New ListViewItem.ListViewSubItem
 
@@ -1199,9 +1217,9 @@ L0:
 
         FrmL.lstvLista.Items.Add(LsI)
 
-        ' Spins with no timeout until the saved file is visible on disk. The list entry is already
-        ' added, so the merge expects this path to exist.
-        Do While File.Exists(AppoNome) = False
+        ' Spins until the saved file is visible on disk, unless an error was handled above. The list
+        ' entry is already added, so the merge expects this path to exist.
+        Do While File.Exists(AppoNome) = False AndAlso Errore = False
         Loop
 
         ' The one-second pause also makes the next call's Now differ, so the next sheet gets a
@@ -1214,6 +1232,7 @@ L0:
 
         Exit Sub
 L0:
+        Errore = True
         If GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - SalvaFile Sintetico", False) <> "N" Then Resume Next
         Cursor.Current = Cursors.Default
         Exit Sub

@@ -141,6 +141,8 @@ Partial Public Class clsStampaModelloOrdinario
             ' so everything under it, to that one progressive.
             If Progressivo <> 0 Then
                 FiltroSingoloprogessivo = " AND PROGRESSIVO=" & Progressivo & " "
+            Else
+                FiltroSingoloprogessivo = ""
             End If
 
 

@@ -56,6 +56,10 @@ Partial Public Class clsStampaModelloOrdinario
         FrmL.OrdinaLista()
 
         If FrmL.lstvLista.Items.Count = 0 Then
+            FrmL.Close()
+            FrmL.Dispose()
+            frmProg.Close()
+            frmProg.Dispose()
             MsgBox("Nessuna stampa creata", vbInformation + vbOKOnly, "Controllo:")
             Exit Sub
         End If

@@ -788,15 +788,15 @@ Public Class clsStampaModelloSintetico
 
                         Next
 
-                        ' Cells 8, 14 and 34 each become 12 boxes. A "0" at a position leaves that
-                        ' box empty and anything else marks it, so "010000000001" marks boxes 2
-                        ' and 12.
+                        ' Cells 8, 14 and 34 each become 12 boxes. A "0" at a position, or a
+                        ' position past the end, leaves that box empty and anything else marks it,
+                        ' so "010000000001" marks boxes 2 and 12.
                         F4(8) = Trim(F4(8))
 
                         For ID = 1 To 12
                             CF_B_1ab(ID) = Mid(F4(8), ID, 1)
 
-                            If CF_B_1ab(ID) = "0" Then
+                            If CF_B_1ab(ID) = "0" OrElse CF_B_1ab(ID) = "" Then
                                 CF_B_1ab(ID) = ""
                             Else
                                 CF_B_1ab(ID) = "X"
@@ -808,7 +808,7 @@ Public Class clsStampaModelloSintetico
                         For ID = 1 To 12
                             CF_B_1c1(ID) = Mid(F4(14), ID, 1)
 
-                            If CF_B_1c1(ID) = "0" Then
+                            If CF_B_1c1(ID) = "0" OrElse CF_B_1c1(ID) = "" Then
                                 CF_B_1c1(ID) = ""
                             Else
                                 CF_B_1c1(ID) = "X"
@@ -820,7 +820,7 @@ Public Class clsStampaModelloSintetico
                         For ID = 1 To 12
                             CF_B_1c2(ID) = Mid(F4(34), ID, 1)
 
-                            If CF_B_1c2(ID) = "0" Then
+                            If CF_B_1c2(ID) = "0" OrElse CF_B_1c2(ID) = "" Then
                                 CF_B_1c2(ID) = ""
                             Else
                                 CF_B_1c2(ID) = "X"

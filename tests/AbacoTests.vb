@@ -79,6 +79,7 @@ Public Class AbacoTests
         Dim d = r.Modello.dsD.Tables("D").Rows
         Assert.Equal({"BNCLRA75B45F205V", "01234567897"}, d.Cast(Of DataRow).Select(Function(x) CStr(x("CF"))))
         Assert.Equal("BIANCHI", d(0)("COGNOME"))
+        Assert.Equal("TORINO TO", d(0)("COMUNE2015") & " " & d(0)("PR2015"))
         Dim h = r.Modello.dsH.Tables("H").Rows
         Dim importi = Function(x As DataRow) String.Join(" ", {"AU001001", "AU001004", "AU001005", "AU001007", "AU001008", "AU001009"}.Select(Function(c) CStr(x(c))))
         Assert.Equal("A 1500 100 50 1350 270", importi(h(0)))

@@ -131,7 +131,28 @@ Public Class ModelloTests
             End Function)
         Assert.True(aperto)
         Assert.Equal({"Certificazione Unica 2016|", "Controllo|Campo 1 - Codice Fiscale obbligatorio.", "Controllo|Campo 3 - Nome obbligatorio. Continuare?"}, visti.Take(3))
+        Assert.Single(visti, "Controllo|Campo 3 - Nome obbligatorio. Continuare?")
         Assert.Equal({"VRDLGU75B02F205A|True"}, {Griglia(f, "CF").Single() & "|" & Griglia(f, "DatoAnomalo").Single()})
+    End Sub
+
+    ' Ok's checks, every answer Yes: 12 digits are no VAT number, a spouse's code wants the spouse
+    ' box ticked, and with point 1 at "N" section H may hold the amounts of points 13, 15 and 16.
+    <Fact>
+    Public Sub J33_PartitaIVAConiugeESommeConCausaleN()
+        Dim f = ApriModello()
+        Dim visti = ConDialoghi(Sub() Comando(f, "cmdInserisci"),
+            Function(d, t)
+                Dim cu = TryCast(d, frmCU)
+                If cu Is Nothing Then Return DialogResult.Yes
+                cu.txtCF.Text = "012345678970" : cu.txtCOGNOME.Text = "ALFA SRL"
+                cu.chkQuadroG.Checked = True : cu.txtDB601004.Text = "BNCLRA85C45H501Z"
+                cu.chkQuadroH.Checked = True : cu.cmbAU001001.SelectedValue = "N" : cu.txtAU001013.Value = 100
+                Ok(cu)
+                Return DialogResult.None
+            End Function)
+        Assert.Contains("Controllo|Campo 1 - Codice fiscale formalmente errato. Continuare?", visti)
+        Assert.Contains("Controllo|In presenza del Codice fiscale del coniuge è obbligatorio spuntare il campo coniuge. Continuare?", visti)
+        Assert.DoesNotContain(visti, Function(v) v.Contains("il campo 13 deve essere 0"))
     End Sub
 
     <Fact>
@@ -193,6 +214,11 @@ Public Class ModelloTests
         Assert.Equal({"BIANCHI"}, Griglia(f, "COGNOME"))
         f.txtFiltro.Text = ""
         Assert.Equal({"VERDI", "BIANCHI"}, Griglia(f, "COGNOME"))
+        ' A payee added while the filter hides every row takes the next free number.
+        f.txtFiltro.Text = "nessuno"
+        PercipienteCompleto(f, "RSSMRA80A01H501U", "ROSSI")
+        f.txtFiltro.Text = ""
+        Assert.Equal({"1", "2", "3"}, Griglia(f, "PROGRESSIVO"))
     End Sub
 
     <Fact>

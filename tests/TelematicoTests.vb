@@ -77,7 +77,7 @@ Public Class TelematicoTests
             rs.Close()
         Next
         Aggiungi("H", "ID", id, "CodiceAz", codiceAz, "PROGRESSIVO", 2, "CF", "BNCLRA75B41F205X", "MODULO", 1,
-                 "AU001001", "A", "AU001004", 1500.0, "AU001008", 1500.0).Close()
+                 "AU001001", "A", "AU001004", 1500.0, "AU001008", 1500.0, "AU001033", "B").Close()
         Return id
     End Function
 
@@ -175,7 +175,7 @@ Public Class TelematicoTests
         Dim fr = Leggi("SELECT * FROM AB_FRONTESPIZIO").Single()
         Assert.Equal("2 True", fr("TIPO_IMPEGNO") & " " & fr("IMPEGNO"))
         Dim h = Leggi("SELECT * FROM H WHERE ID=?", id).Single()
-        Assert.Equal("BNCLRA75B41F205X 1500", String.Join(" ", h("CF"), h("AU001004")))
+        Assert.Equal("BNCLRA75B41F205X 1500 B", String.Join(" ", h("CF"), h("AU001004"), h("AU001033")))
     End Sub
 
     <Fact>

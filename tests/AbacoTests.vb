@@ -1,6 +1,6 @@
 Imports CU2016
 
-' Import from Abaco (J8 companies, J22 H payees) against the stand-in Abaco database made from
+' Import from Abaco (companies, section H payees) against the stand-in Abaco database made from
 ' Dati/AbacoProva.sql, in the folder named by AbaAziendale/Costanti/CartellaProgramma.
 Public Class AbacoTests
     Implements IDisposable

@@ -1,7 +1,7 @@
 Imports CU2016
 Imports RegistrazioneCU2016
 
-' Start-up (J1, J4) and the company list and company screen (J5, J6, J7, J12, J13), through the
+' Start-up and the company list and company screen, through the
 ' program's forms on a fresh data file; the forms left open are closed after each test.
 Public Class AvvioTests
     Implements IDisposable
@@ -79,7 +79,7 @@ Public Class AvvioTests
     End Function
 
     <Fact>
-    Public Sub AvvioConverteIlFileEMostraLeAziende()    ' J1, J4
+    Public Sub AvvioConverteIlFileEMostraLeAziende()
         Dim dati = NuovoFileDati()
         ChiudiBase()
         basModulo.Base.ConnectionString = dati.Connessione
@@ -101,7 +101,7 @@ Public Class AvvioTests
     End Sub
 
     <Fact>
-    Public Sub DatiAziendaControllatiPoiSalvati()    ' J12
+    Public Sub DatiAziendaControllatiPoiSalvati()
         ApriProgramma()
         F.frmInputAzienda.Show()
         F.frmInputAzienda.cmdCreaNuova.PerformClick()
@@ -120,7 +120,7 @@ Public Class AvvioTests
     End Sub
 
     <Fact>
-    Public Sub AziendaApertaDallElenco()    ' J5
+    Public Sub AziendaApertaDallElenco()
         ApriProgramma()
         NuovaAzienda()
         Dim cod = NuovaAzienda("VRDLGU75B02F205X", "VERDI")
@@ -135,7 +135,7 @@ Public Class AvvioTests
     End Sub
 
     <Fact>
-    Public Sub SecondaAziendaRifiutataInProva()    ' J6
+    Public Sub SecondaAziendaRifiutataInProva()
         NuovoFileDati()
         Avvia()
         NuovaAzienda()
@@ -150,7 +150,7 @@ Public Class AvvioTests
     End Sub
 
     <Fact>
-    Public Sub AziendaEliminataConISuoiModelli()    ' J7
+    Public Sub AziendaEliminataConISuoiModelli()
         ApriProgramma()
         Dim cod = NuovaAzienda()
         Dim altra = NuovaAzienda("VRDLGU75B02F205X", "VERDI")
@@ -172,7 +172,7 @@ Public Class AvvioTests
 
     ' The instructions and the FAQ are handed to the desktop's opener (here one that records them).
     <Fact>
-    Public Sub IstruzioniEFaqPassateAllApertura()    ' J11
+    Public Sub IstruzioniEFaqPassateAllApertura()
         Dim cartella = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
         Dim registro = IO.Path.Combine(cartella, "aperti.txt")
         IO.File.WriteAllText(IO.Path.Combine(cartella, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$*"" >> " & registro & vbLf)
@@ -199,7 +199,7 @@ Public Class AvvioTests
     End Sub
 
     <Fact>
-    Public Sub ModelloNuovoOppureRichiamato()    ' J13
+    Public Sub ModelloNuovoOppureRichiamato()
         ApriProgramma()
         Dim cod = NuovaAzienda()
         F.frmGestioneModello.Show()

@@ -1,7 +1,7 @@
 Imports CU2016
 Imports Tests.ModelloAltriTests
 
-' The payee editor frmCU (jobs J29-J32), opened by frmModello's "Nuovo Rigo" on a new model.
+' The payee editor frmCU, opened by frmModello's "Nuovo Rigo" on a new model.
 Public Class CertificazioneTests
     Implements IDisposable
 
@@ -46,7 +46,7 @@ Public Class CertificazioneTests
     End Sub
 
     <Fact>
-    Public Sub J29_CodiceFiscaleEComuneCompilanoGliAltriCampi()
+    Public Sub CodiceFiscaleEComuneCompilanoGliAltriCampi()
         Dim letti As String() = Nothing
         Assert.Empty(SuNuovoRigo(
             Sub(cu)
@@ -58,7 +58,7 @@ Public Class CertificazioneTests
     End Sub
 
     <Fact>
-    Public Sub J30_ModuliDelQuadroGETuttiIMesi()
+    Public Sub ModuliDelQuadroGETuttiIMesi()
         Dim letti As New List(Of String)
         Dim righe As String() = Nothing
         SuNuovoRigo(
@@ -89,7 +89,7 @@ Public Class CertificazioneTests
     End Sub
 
     <Fact>
-    Public Sub J31_QuadroHCalcolaIlCampo8EModuli()
+    Public Sub QuadroHCalcolaIlCampo8EModuli()
         Dim letti As New List(Of String)
         Dim righe As String() = Nothing
         SuNuovoRigo(
@@ -118,7 +118,7 @@ Public Class CertificazioneTests
 
     ' Self-employed "Dati Fiscali": each box of points 12-19 stands right under its own label.
     <Fact>
-    Public Sub J31_IPunti12_19HannoIlCampoSottoLaPropriaEtichetta()
+    Public Sub IPunti12_19HannoIlCampoSottoLaPropriaEtichetta()
         Dim scarti As New List(Of Integer)
         SuNuovoRigo(
             Sub(cu)
@@ -131,7 +131,7 @@ Public Class CertificazioneTests
     End Sub
 
     <Fact>
-    Public Sub J32_DoppioClicSulCodiceAnnotazioneAggiungeLaDescrizione()
+    Public Sub DoppioClicSulCodiceAnnotazioneAggiungeLaDescrizione()
         Dim testo As String = Nothing
         Dim visti = SuNuovoRigo(
             Sub(cu)

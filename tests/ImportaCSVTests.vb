@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 Imports CU2016
 
-' J10 and J21: the sample CSV files and the payee import of frmImportaCSV, opened on a new model
+' The sample CSV files and the payee import of frmImportaCSV, opened on a new model
 ' by frmModello's command "Importa Percipienti da File CSV".
 Public Class ImportaCSVTests
     Implements IDisposable

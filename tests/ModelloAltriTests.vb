@@ -1,6 +1,6 @@
 Imports CU2016
 
-' The model window's other commands (jobs J23-J28), through frmModello as the program opens it,
+' The model window's other commands, through frmModello as the program opens it,
 ' on a fresh data file with one company.
 Public Class ModelloAltriTests
     Implements IDisposable
@@ -80,7 +80,7 @@ Public Class ModelloAltriTests
     End Function
 
     <Fact>
-    Public Sub J23_RichiamaCopiaLeCertificazioniSpuntateConIModuli()
+    Public Sub RichiamaCopiaLeCertificazioniSpuntateConIModuli()
         Dim f = ApriModello()
         NuovoPercipiente(f, "VRDLGU75B02F205A", "VERDI", g:=True, h:=True)
         NuovoPercipiente(f, "BNCLRA85C45H501Z", "BIANCHI")
@@ -110,7 +110,7 @@ Public Class ModelloAltriTests
     End Sub
 
     <Fact>
-    Public Sub J24_J25_InProvaLeStampeRestanoChiuse()
+    Public Sub InProvaLeStampeRestanoChiuse()
         Dim f = ApriModello()
         NuovoPercipiente(f, "VRDLGU75B02F205A", "VERDI")
         Clic(f.rptcD, 0, 31)
@@ -133,7 +133,7 @@ Public Class ModelloAltriTests
     End Sub
 
     <Fact>
-    Public Sub J26_EliminaModelloToglieLeSueRighe()
+    Public Sub EliminaModelloToglieLeSueRighe()
         Dim f = ApriModello()
         NuovoPercipiente(f, "VRDLGU75B02F205A", "VERDI", g:=True, h:=True)
         Assert.Empty(ConDialoghi(Sub() Comando(f, "cmdSalva")))
@@ -149,7 +149,7 @@ Public Class ModelloAltriTests
     End Sub
 
     <Fact>
-    Public Sub J27_ChiudendoSiRispondeSiESiSalva()
+    Public Sub ChiudendoSiRispondeSiESiSalva()
         Dim f = ApriModello()
         f.txtFIRMAST.Text = "MARIO ROSSI"
         Dim titolo = f.Text
@@ -162,7 +162,7 @@ Public Class ModelloAltriTests
 
     ' "Invia file" answered Annulla keeps the model; leaving it later goes back to the company.
     <Fact>
-    Public Sub J27_InviaFileAnnullatoPoiSceltaModelliTornaAllAzienda()
+    Public Sub InviaFileAnnullatoPoiSceltaModelliTornaAllAzienda()
         Dim f = ApriModello()
         ConDialoghi(Sub() Comando(f, "cmdInviaFile"), DialogResult.Cancel)
         Assert.True(f.Visible)
@@ -172,7 +172,7 @@ Public Class ModelloAltriTests
     End Sub
 
     <Fact>
-    Public Sub J28_InformazioniSuApreLaFinestra()
+    Public Sub InformazioniSuApreLaFinestra()
         Dim f = ApriModello()
         Comando(f, "cmdInformazioniSu")
         Dim a = Application.OpenForms.OfType(Of frmAbout).Single()

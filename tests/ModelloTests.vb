@@ -1,7 +1,7 @@
 Imports CU2016
 Imports Tests.ModelloAltriTests
 
-' The model window (frmModello) and the payee editor (frmCU): jobs J14-J20 and J33, through the
+' The model window (frmModello) and the payee editor (frmCU), through the
 ' forms as the program opens them (ModelloAltriTests.ApriModello), on a fresh data file with one
 ' company.
 Public Class ModelloTests
@@ -49,7 +49,7 @@ Public Class ModelloTests
     End Function
 
     <Fact>
-    Public Sub J14_QuadroCTConCodiceDiversoOSezioniAeBInsiemeNonSiSalva()
+    Public Sub QuadroCTConCodiceDiversoOSezioniAeBInsiemeNonSiSalva()
         Dim f = ApriModello()
         f.chkFISCONLINE.Checked = True
         f.txtCTCF.Text = "VRDLGU75B02F205A"
@@ -66,7 +66,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J15_SalvaScriveIlModelloCheSiRichiamaEAzzeraInviato()
+    Public Sub SalvaScriveIlModelloCheSiRichiamaEAzzeraInviato()
         Dim f = ApriModello()
         PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI", g:=True, h:=True)
         f.txtDATAIMPEGNO.Text = "10/02/2016"
@@ -101,7 +101,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J16_NuovoPercipienteConIModuliGEH()
+    Public Sub NuovoPercipienteConIModuliGEH()
         Dim f = ApriModello()
         Dim visti = PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI", g:=True, h:=True)
         Assert.DoesNotContain(visti, Function(v) Not v.StartsWith("Controllo|"))
@@ -113,7 +113,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J33_CodiceFiscaleVuotoRifiutatoEAnomaliaAccettataSegnaIlRigo()
+    Public Sub CodiceFiscaleVuotoRifiutatoEAnomaliaAccettataSegnaIlRigo()
         Dim f = ApriModello()
         Dim aperto As Boolean
         Dim visti = ConDialoghi(Sub() Comando(f, "cmdInserisci"),
@@ -138,7 +138,7 @@ Public Class ModelloTests
     ' Ok's checks, every answer Yes: 12 digits are no VAT number, a spouse's code wants the spouse
     ' box ticked, and with point 1 at "N" section H may hold the amounts of points 13, 15 and 16.
     <Fact>
-    Public Sub J33_PartitaIVAConiugeESommeConCausaleN()
+    Public Sub PartitaIVAConiugeESommeConCausaleN()
         Dim f = ApriModello()
         Dim visti = ConDialoghi(Sub() Comando(f, "cmdInserisci"),
             Function(d, t)
@@ -156,7 +156,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J17_ModificaApreIlRigoEOkLoSovrascrive()
+    Public Sub ModificaApreIlRigoEOkLoSovrascrive()
         Dim f = ApriModello()
         PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")
         PercipienteCompleto(f, "BNCLRA85C45H501Z", "BIANCHI", h:=True)
@@ -189,7 +189,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J18_EliminaUnRigoConIModuliPoiTuttoLElenco()
+    Public Sub EliminaUnRigoConIModuliPoiTuttoLElenco()
         Dim f = ApriModello()
         PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI", h:=True)
         PercipienteCompleto(f, "BNCLRA85C45H501Z", "BIANCHI", h:=True)
@@ -204,7 +204,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J19_FiltroETarghettaAnomalie()
+    Public Sub FiltroETarghettaAnomalie()
         Dim f = ApriModello()
         PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")
         Assert.False(f.lblAnamalieDettagli.Visible)
@@ -222,7 +222,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J19_IlPercipienteAnomaloERosso()
+    Public Sub IlPercipienteAnomaloERosso()
         Dim f = ApriModello()
         PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")
         PercipienteCompleto(f, "BNCLRA85C45H501Z", "BIANCHI", g:=True)
@@ -238,7 +238,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J19_LaRigaDeiFiltriFiltraPerColonna()
+    Public Sub LaRigaDeiFiltriFiltraPerColonna()
         Dim f = ApriModello()
         PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")
         PercipienteCompleto(f, "BNCLRA85C45H501Z", "BIANCHI")
@@ -252,7 +252,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J20_StampaElencoApreLAnteprimaDeiPercipienti()
+    Public Sub StampaElencoApreLAnteprimaDeiPercipienti()
         Dim f = ApriModello()
         PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")
         Assert.Empty(Dialoghi(Sub() Comando(f, "cmdStampaLista")))

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports CU2016
 
-' J36 (create the telematic file), J9 (import it back) and J34 (list the models to send), on
+' Creating the telematic file, importing it back and listing the models to send, on
 ' frmInvioTelematico and frmImportaFile as the program shows them, with frmStart's it-IT culture.
 ' The file is made behind the VersioneDemo check of cmdTelematico_Click, by its own next step.
 Public Class TelematicoTests
@@ -115,7 +115,7 @@ Public Class TelematicoTests
     End Function
 
     <Fact>
-    Public Sub J36_CreaFileConRecordDaABaZeInviato()
+    Public Sub CreaFileConRecordDaABaZeInviato()
         Dim id = Modello()
         Dim f = Mostra(Of frmInvioTelematico)()
         Dim riga = Righe(f).Single()
@@ -134,7 +134,7 @@ Public Class TelematicoTests
     End Sub
 
     <Fact>
-    Public Sub J36_SenzaModelloSpuntatoControlladatiRifiuta()
+    Public Sub SenzaModelloSpuntatoControlladatiRifiuta()
         Modello()
         Dim f = Mostra(Of frmInvioTelematico)()
 
@@ -155,7 +155,7 @@ Public Class TelematicoTests
     End Function
 
     <Fact>
-    Public Sub J9_IlFileCreatoSiReimportaInUnFileDatiVuoto()
+    Public Sub IlFileCreatoSiReimportaInUnFileDatiVuoto()
         Modello()
         Dim f = Mostra(Of frmInvioTelematico)()
         Righe(f).Single().Cells(0).Value = True
@@ -179,7 +179,7 @@ Public Class TelematicoTests
     End Sub
 
     <Fact>
-    Public Sub J9_UnFileDiTestoNonTelematicoERifiutato()
+    Public Sub UnFileDiTestoNonTelematicoERifiutato()
         Dim percorso = IO.Path.Combine(Cartella, "note.txt")
         IO.File.WriteAllText(percorso, "Buongiorno a tutti," & vbCrLf & "Cordiali saluti" & vbCrLf & "Distinti saluti" & vbCrLf)
 
@@ -191,7 +191,7 @@ Public Class TelematicoTests
     End Sub
 
     <Fact>
-    Public Sub J34_IlSoggettoSceltoElencaIModelliDaInviareEPoiAncheGliInviati()
+    Public Sub IlSoggettoSceltoElencaIModelliDaInviareEPoiAncheGliInviati()
         Modello()
         Modello("2", "09876543210")
         Modello("2", "09876543210", inviato:=True)

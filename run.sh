@@ -34,17 +34,17 @@ print(next((x.text or "" for x in E.parse(sys.argv[1]).getroot() if x.get("name"
   echo "${v:-/usr/share/ZallaFen/CU2016/Dati2016.mdb}"
 }
 
-# Makes the data file from 001_CU2016/Dati/Dati2016.sql when it is missing, and puts the
-# templates (001_CU2016/Dati/Modelli) beside it.
+# Makes the data file from CU2016/Dati/Dati2016.sql when it is missing, and puts the
+# templates (CU2016/Dati/Modelli) beside it.
 makedata() {
   local db dir
   db=$(datafile) ; dir=$(dirname "$db")
   mkdir -p "$dir"
   if [ ! -f "$db" ]; then
-    sqlite3 -bail "$db" ".read '$ROOT/001_CU2016/Dati/Dati2016.sql'" || { rm -f "$db" ; exit 1 ; }
+    sqlite3 -bail "$db" ".read '$ROOT/CU2016/Dati/Dati2016.sql'" || { rm -f "$db" ; exit 1 ; }
     echo "made $db"
   fi
-  if [ -d 001_CU2016/Dati/Modelli ] && [ ! -d "$dir/Modelli" ]; then cp -r 001_CU2016/Dati/Modelli "$dir/" ; fi
+  if [ -d CU2016/Dati/Modelli ] && [ ! -d "$dir/Modelli" ]; then cp -r CU2016/Dati/Modelli "$dir/" ; fi
 }
 
 # stubs/rundll32.exe, the "Open with" the code falls back to for links and documents (README).
@@ -70,7 +70,7 @@ PY
     ;;
   start)
     install
-    exe="$ROOT/001_CU2016/src/bin/Debug/net48/CU2016.exe"
+    exe="$ROOT/CU2016/src/bin/Debug/net48/CU2016.exe"
     if [ ! -f "$exe" ] || [ -n "$(find . -name '*.vb*' -newer "$exe" -not -path '*/obj/*' -not -path '*/bin/*' | head -1)" ]; then build || true ; fi
     [ -f "$exe" ] || { echo "CU2016.exe is not built yet (see README)." ; exit 1 ; }
     makedata

@@ -1,4 +1,4 @@
-' For the tests: a fresh data file made from the shipped 001_CU2016/Dati/Dati2016.sql, as
+' For the tests: a fresh data file made from the shipped CU2016/Dati/Dati2016.sql, as
 ' ./run.sh makes it (sqlite3 .read), with the templates (Dati/Modelli) beside it when present.
 Public Module TestData
 

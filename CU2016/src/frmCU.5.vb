@@ -274,7 +274,7 @@ ErrProc:
         ' When GestioneERRORE returns anything but "N", execution resumes after the failing
         ' statement. On "N" the method ends and the remaining lists stay as they are.
         If GestioneERRORE(Err.Number, Err.Description, "RiempiCombo", False) <> "N" Then Resume Next
-        If Not rec Is Nothing AndAlso rec.State = ADODB.ObjectStateEnum.adStateOpen Then rec.Close()
+        If rec.State = ADODB.ObjectStateEnum.adStateOpen Then rec.Close()
     End Sub
 
     ''' <summary>

@@ -1558,9 +1558,9 @@ GESTIONE_ERRORE:
             Resume Next
         End If
 
-        If Not Rs3 Is Nothing AndAlso Rs3.State <> ObjectStateEnum.adStateClosed Then Rs3.Close()
-        If Not Rs1 Is Nothing AndAlso Rs1.State <> ObjectStateEnum.adStateClosed Then Rs1.Close()
-        If Not Rs2 Is Nothing AndAlso Rs2.State <> ObjectStateEnum.adStateClosed Then Rs2.Close()
+        If Rs3.State <> ObjectStateEnum.adStateClosed Then Rs3.Close()
+        If Rs1.State <> ObjectStateEnum.adStateClosed Then Rs1.Close()
+        If Rs2.State <> ObjectStateEnum.adStateClosed Then Rs2.Close()
         If Not Base Is Nothing AndAlso Base.State <> ObjectStateEnum.adStateClosed Then Base.Close()
         Base = Nothing
 

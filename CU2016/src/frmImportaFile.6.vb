@@ -5,9 +5,9 @@ Partial Public Class frmImportaFile
     ''' Copies one imported batch, identified by IDcom, into the company identified by
     ''' IDcomAziendaPresente. Each D row of the batch becomes a new D row numbered from the next
     ''' free PROGRESSIVO of that company. Its H, G1, G2 and G3 rows are copied with the same new
-    ''' number. Once every D row has been handled with no error skipped, the imported batch is passed to
-    ''' EliminaModelloImportato. Errors are handed to GestioneERRORE, and the user either skips them
-    ''' or ends the program.
+    ''' number. Once every D row has been handled with no error skipped, the imported batch is
+    ''' passed to EliminaModelloImportato. Errors are handed to GestioneERRORE, and the user either
+    ''' skips them or ends the program.
     ''' </summary>
     Private Sub FondiDichiarazioni()
         ' Each table has a pair of recordsets: the plain name is the destination and the name

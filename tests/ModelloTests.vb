@@ -1,7 +1,7 @@
 Imports CU2016
 Imports Tests.ModelloAltriTests
 
-' The model window (frmModello) and the payee editor (frmCU): jobs J14-J20 and J33, through the
+' The model window (frmModello) and the payee editor (frmCU), through the
 ' forms as the program opens them (ModelloAltriTests.ApriModello), on a fresh data file with one
 ' company.
 Public Class ModelloTests
@@ -49,7 +49,7 @@ Public Class ModelloTests
     End Function
 
     <Fact>
-    Public Sub J14_QuadroCTConCodiceDiversoOSezioniAeBInsiemeNonSiSalva()
+    Public Sub QuadroCTConCodiceDiversoOSezioniAeBInsiemeNonSiSalva()
         Dim f = ApriModello()
         f.chkFISCONLINE.Checked = True
         f.txtCTCF.Text = "VRDLGU75B02F205A"
@@ -66,7 +66,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J15_SalvaScriveIlModelloCheSiRichiamaEAzzeraInviato()
+    Public Sub SalvaScriveIlModelloCheSiRichiamaEAzzeraInviato()
         Dim f = ApriModello()
         PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI", g:=True, h:=True)
         f.txtDATAIMPEGNO.Text = "10/02/2016"
@@ -101,7 +101,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J16_NuovoPercipienteConIModuliGEH()
+    Public Sub NuovoPercipienteConIModuliGEH()
         Dim f = ApriModello()
         Dim visti = PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI", g:=True, h:=True)
         Assert.DoesNotContain(visti, Function(v) Not v.StartsWith("Controllo|"))
@@ -113,7 +113,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J33_CodiceFiscaleVuotoRifiutatoEAnomaliaAccettataSegnaIlRigo()
+    Public Sub CodiceFiscaleVuotoRifiutatoEAnomaliaAccettataSegnaIlRigo()
         Dim f = ApriModello()
         Dim aperto As Boolean
         Dim visti = ConDialoghi(Sub() Comando(f, "cmdInserisci"),
@@ -131,11 +131,32 @@ Public Class ModelloTests
             End Function)
         Assert.True(aperto)
         Assert.Equal({"Certificazione Unica 2016|", "Controllo|Campo 1 - Codice Fiscale obbligatorio.", "Controllo|Campo 3 - Nome obbligatorio. Continuare?"}, visti.Take(3))
+        Assert.Single(visti, "Controllo|Campo 3 - Nome obbligatorio. Continuare?")
         Assert.Equal({"VRDLGU75B02F205A|True"}, {Griglia(f, "CF").Single() & "|" & Griglia(f, "DatoAnomalo").Single()})
     End Sub
 
+    ' Ok's checks, every answer Yes: 12 digits are no VAT number, a spouse's code wants the spouse
+    ' box ticked, and with point 1 at "N" section H may hold the amounts of points 13, 15 and 16.
     <Fact>
-    Public Sub J17_ModificaApreIlRigoEOkLoSovrascrive()
+    Public Sub PartitaIVAConiugeESommeConCausaleN()
+        Dim f = ApriModello()
+        Dim visti = ConDialoghi(Sub() Comando(f, "cmdInserisci"),
+            Function(d, t)
+                Dim cu = TryCast(d, frmCU)
+                If cu Is Nothing Then Return DialogResult.Yes
+                cu.txtCF.Text = "012345678970" : cu.txtCOGNOME.Text = "ALFA SRL"
+                cu.chkQuadroG.Checked = True : cu.txtDB601004.Text = "BNCLRA85C45H501Z"
+                cu.chkQuadroH.Checked = True : cu.cmbAU001001.SelectedValue = "N" : cu.txtAU001013.Value = 100
+                Ok(cu)
+                Return DialogResult.None
+            End Function)
+        Assert.Contains("Controllo|Campo 1 - Codice fiscale formalmente errato. Continuare?", visti)
+        Assert.Contains("Controllo|In presenza del Codice fiscale del coniuge è obbligatorio spuntare il campo coniuge. Continuare?", visti)
+        Assert.DoesNotContain(visti, Function(v) v.Contains("il campo 13 deve essere 0"))
+    End Sub
+
+    <Fact>
+    Public Sub ModificaApreIlRigoEOkLoSovrascrive()
         Dim f = ApriModello()
         PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")
         PercipienteCompleto(f, "BNCLRA85C45H501Z", "BIANCHI", h:=True)
@@ -168,7 +189,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J18_EliminaUnRigoConIModuliPoiTuttoLElenco()
+    Public Sub EliminaUnRigoConIModuliPoiTuttoLElenco()
         Dim f = ApriModello()
         PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI", h:=True)
         PercipienteCompleto(f, "BNCLRA85C45H501Z", "BIANCHI", h:=True)
@@ -183,7 +204,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J19_FiltroETarghettaAnomalie()
+    Public Sub FiltroETarghettaAnomalie()
         Dim f = ApriModello()
         PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")
         Assert.False(f.lblAnamalieDettagli.Visible)
@@ -193,10 +214,15 @@ Public Class ModelloTests
         Assert.Equal({"BIANCHI"}, Griglia(f, "COGNOME"))
         f.txtFiltro.Text = ""
         Assert.Equal({"VERDI", "BIANCHI"}, Griglia(f, "COGNOME"))
+        ' A payee added while the filter hides every row takes the next free number.
+        f.txtFiltro.Text = "nessuno"
+        PercipienteCompleto(f, "RSSMRA80A01H501U", "ROSSI")
+        f.txtFiltro.Text = ""
+        Assert.Equal({"1", "2", "3"}, Griglia(f, "PROGRESSIVO"))
     End Sub
 
     <Fact>
-    Public Sub J19_IlPercipienteAnomaloERosso()
+    Public Sub IlPercipienteAnomaloERosso()
         Dim f = ApriModello()
         PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")
         PercipienteCompleto(f, "BNCLRA85C45H501Z", "BIANCHI", g:=True)
@@ -212,7 +238,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J19_LaRigaDeiFiltriFiltraPerColonna()
+    Public Sub LaRigaDeiFiltriFiltraPerColonna()
         Dim f = ApriModello()
         PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")
         PercipienteCompleto(f, "BNCLRA85C45H501Z", "BIANCHI")
@@ -226,7 +252,7 @@ Public Class ModelloTests
     End Sub
 
     <Fact>
-    Public Sub J20_StampaElencoApreLAnteprimaDeiPercipienti()
+    Public Sub StampaElencoApreLAnteprimaDeiPercipienti()
         Dim f = ApriModello()
         PercipienteCompleto(f, "VRDLGU75B02F205A", "VERDI")
         Assert.Empty(Dialoghi(Sub() Comando(f, "cmdStampaLista")))

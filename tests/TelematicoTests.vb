@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports CU2016
 
-' J36 (create the telematic file), J9 (import it back) and J34 (list the models to send), on
+' Creating the telematic file, importing it back and listing the models to send, on
 ' frmInvioTelematico and frmImportaFile as the program shows them, with frmStart's it-IT culture.
 ' The file is made behind the VersioneDemo check of cmdTelematico_Click, by its own next step.
 Public Class TelematicoTests
@@ -77,7 +77,7 @@ Public Class TelematicoTests
             rs.Close()
         Next
         Aggiungi("H", "ID", id, "CodiceAz", codiceAz, "PROGRESSIVO", 2, "CF", "BNCLRA75B41F205X", "MODULO", 1,
-                 "AU001001", "A", "AU001004", 1500.0, "AU001008", 1500.0).Close()
+                 "AU001001", "A", "AU001004", 1500.0, "AU001008", 1500.0, "AU001033", "B").Close()
         Return id
     End Function
 
@@ -115,7 +115,7 @@ Public Class TelematicoTests
     End Function
 
     <Fact>
-    Public Sub J36_CreaFileConRecordDaABaZeInviato()
+    Public Sub CreaFileConRecordDaABaZeInviato()
         Dim id = Modello()
         Dim f = Mostra(Of frmInvioTelematico)()
         Dim riga = Righe(f).Single()
@@ -134,7 +134,7 @@ Public Class TelematicoTests
     End Sub
 
     <Fact>
-    Public Sub J36_SenzaModelloSpuntatoControlladatiRifiuta()
+    Public Sub SenzaModelloSpuntatoControlladatiRifiuta()
         Modello()
         Dim f = Mostra(Of frmInvioTelematico)()
 
@@ -155,7 +155,7 @@ Public Class TelematicoTests
     End Function
 
     <Fact>
-    Public Sub J9_IlFileCreatoSiReimportaInUnFileDatiVuoto()
+    Public Sub IlFileCreatoSiReimportaInUnFileDatiVuoto()
         Modello()
         Dim f = Mostra(Of frmInvioTelematico)()
         Righe(f).Single().Cells(0).Value = True
@@ -175,11 +175,11 @@ Public Class TelematicoTests
         Dim fr = Leggi("SELECT * FROM AB_FRONTESPIZIO").Single()
         Assert.Equal("2 True", fr("TIPO_IMPEGNO") & " " & fr("IMPEGNO"))
         Dim h = Leggi("SELECT * FROM H WHERE ID=?", id).Single()
-        Assert.Equal("BNCLRA75B41F205X 1500", String.Join(" ", h("CF"), h("AU001004")))
+        Assert.Equal("BNCLRA75B41F205X 1500 B", String.Join(" ", h("CF"), h("AU001004"), h("AU001033")))
     End Sub
 
     <Fact>
-    Public Sub J9_UnFileDiTestoNonTelematicoERifiutato()
+    Public Sub UnFileDiTestoNonTelematicoERifiutato()
         Dim percorso = IO.Path.Combine(Cartella, "note.txt")
         IO.File.WriteAllText(percorso, "Buongiorno a tutti," & vbCrLf & "Cordiali saluti" & vbCrLf & "Distinti saluti" & vbCrLf)
 
@@ -191,7 +191,7 @@ Public Class TelematicoTests
     End Sub
 
     <Fact>
-    Public Sub J34_IlSoggettoSceltoElencaIModelliDaInviareEPoiAncheGliInviati()
+    Public Sub IlSoggettoSceltoElencaIModelliDaInviareEPoiAncheGliInviati()
         Modello()
         Modello("2", "09876543210")
         Modello("2", "09876543210", inviato:=True)

@@ -27,13 +27,13 @@ Public Class AttivazioneTests
                     Dim f As Form = Nothing
                     Do Until f IsNot Nothing AndAlso f.IsHandleCreated
                         If Now > limite Then Throw New TimeoutException()
-                        Application.DoEvents()
+                        DoEventsTraDueThread()
                         f = Application.OpenForms.OfType(Of frmAttivazioneLicenza)().FirstOrDefault()
                     Loop
                     f.BeginInvoke(Sub() agisci(f))
                     Do Until Reg.FinitoAttivazione()
                         If Now > limite Then Throw New TimeoutException()
-                        Application.DoEvents()
+                        DoEventsTraDueThread()
                     Loop
                 End Sub,
                 Function(m, testo)

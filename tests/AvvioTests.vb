@@ -59,8 +59,7 @@ Public Class AvvioTests
                 Dim limite = Now.AddSeconds(60)
                 Do Until Application.OpenForms.OfType(Of frmInputAzienda).Any()
                     If Now > limite Then Throw New TimeoutException()
-                    Application.DoEvents()
-                    Threading.Thread.Sleep(10)
+                    DoEventsTraDueThread()
                 Loop
             End Sub,
             Function(d, testo)

@@ -45,4 +45,15 @@ Public Module TestDialogs
         If campo Is Nothing Then Return ""
         Return CStr(campo.GetValue(f))
     End Function
+
+    ''' <summary>One Application.DoEvents on the test's thread while the activation form runs on a thread
+    ''' of its own, as frmStart waits for it. Mono's X11 driver may then list a window's areas to repaint
+    ''' while the other thread adds one ("Collection was modified"): that pass is dropped, the next goes on.</summary>
+    Public Sub DoEventsTraDueThread()
+        Try
+            Application.DoEvents()
+        Catch ex As InvalidOperationException
+        End Try
+        Threading.Thread.Sleep(10)
+    End Sub
 End Module

@@ -2,7 +2,8 @@ Imports System.Text.RegularExpressions
 Imports DllStampaModello
 
 ' Part 002: the CU model printed as PDF, called as frmModello's print commands call it (after
-' their VersioneDemo() check), on a fresh data file with one company, one model and two payees.
+' their VersioneDemo() check), on a fresh data file with one company, one model with its CT row,
+' and two payees.
 Public Class StampaTests
 
     Private Shared ReadOnly CF() As String = {"RSSMRA80A01H501U", "VRDLGU75B02F205X"}
@@ -32,6 +33,7 @@ Public Class StampaTests
         base.Open()
         NuovaRiga(base, "AB_AZIENDE", "CodiceAz", "A1", "CF", "01234567890", "RS", "Ditta Prova Srl")
         Dim id = NuovaRiga(base, "AB_FRONTESPIZIO", "CodiceAz", "A1", "DATAFIRMA", "29/02/2016")
+        NuovaRiga(base, "CT", "ID", id, "CodiceAz", "A1", "INTEMAIL", "int@esempio.it", "FIRMASOSTITUTO", True)
         For p = 1 To 2
             NuovaRiga(base, "D", "ID", id, "CodiceAz", "A1", "PROGRESSIVO", p, "CF", CF(p - 1), "COGNOME", "COGNOME" & p, "NOME", "NOME" & p, "DATANASCITA", "05/03/1980")
             NuovaRiga(base, "G1", "ID", id, "CodiceAz", "A1", "PROGRESSIVO", p, "CF", CF(p - 1), "MODULO", 1, "DB001001", 1000.5 * p)
@@ -69,6 +71,8 @@ Public Class StampaTests
         Dim pagine = TestoPagine(pdf)
         Assert.Equal(18, pagine.Count)
         Assert.Contains("01234567890", pagine(0))
+        ' Sheet 2: the intermediary's e-mail once, and the box of the sostituto's signature.
+        Assert.Equal({"int@esempio.it", "X"}, pagine(1).Split(" "c).Where(Function(t) t = "X" OrElse t.Contains("@")))
         For p = 1 To 2
             Dim proprie = pagine.Skip(2 + (p - 1) * 8).Take(8).ToList()
             Assert.All(proprie, Sub(t) Assert.Contains(CF(p - 1), t))

@@ -477,6 +477,10 @@ Partial Public Class clsStampaModelloOrdinario
                     FoglioDue(6) = Rs2.Fields("INTCODSEDEENTRATEL").Value
                     FoglioDue(7) = Rs2.Fields("INTCELLULARE").Value
                     FoglioDue(8) = Rs2.Fields("INTEMAIL").Value
+                    ' The sostituto's signature box, as FISCONLINE's above.
+                    If Rs2.Fields("FIRMASOSTITUTO").Value = True Then
+                        FoglioDue(9) = "X"
+                    End If
                     CreaFoglio2(FoglioDue, CFAZ)
 
                 Else

@@ -314,7 +314,7 @@ Fine1:
 
         PDF.ShowTextAt(120, 360, Dato(7))
         PDF.ShowTextAt(281, 360, Dato(8))
-        PDF.ShowTextAt(363, 432, Dato(8))
+        PDF.ShowTextAt(363, 432, Dato(9))
 
         SalvaFile(PDF)
 
